@@ -44,7 +44,7 @@ Partial Public Class CTActionCenter2
     ''' Dispatches on the sender's Name, so a renamed button no longer matches any Case. Whatever
     ''' the button, CloseFrom(True) still runs at the end.
     ''' </summary>
-    Private Sub Btn_Start_Monitor_OK_Click(sender As Object, e As EventArgs) Handles Btn_Del_Client_OK.Click
+    Private Sub Btn_Start_Monitor_OK_Click(sender As Object, e As EventArgs) Handles Btn_Del_Client_OK.Click, Btn_Edit_Strategy_OK.Click, Btn_Create_Group_OK.Click, Btn_Add_Group_OK.Click, Bnt_Del_Report_OK.Click, Btn_EditModule_OK.Click, Btn_Start_Monitor_OK.Click, Btn_Exit_System_OK.Click, Btn_ReBackup_OK.Click, Btn_Update_Group_OK.Click, Btn_Log_ProblemUpload_OK.Click, Btn_OnlineUpdate_OK.Click, Btn_Deadline_OK.Click, Btn_Device_Del_OK.Click, Btn_TradSwitch_OK.Click, Btn_Device_Exit_OK.Click
         Dim ActiveBTN = CType(sender, Guna.UI2.WinForms.Guna2Button)
         Select Case ActiveBTN.Name
             Case "Btn_Edit_Strategy_OK" : WelviTix.SetListCondition(OnOff, Reverse, Weights, WValue)
@@ -63,8 +63,8 @@ Partial Public Class CTActionCenter2
             Case "Bnt_Del_Report_OK" : WelviTix.SetDelete_Group(True) : WelviTix.SetOpenStartStatus("完成群組刪除程序")
             Case "Btn_EditModule_OK" : CTAddGroupRule.SetSaveEdit()
             Case "Btn_Start_Monitor_OK" : CTLogout.SetStart(True, "")
-            Case "Btn_Exit_System_OK" : WelviTix.Log_Add("系統", "關閉系統設定備份") : WelviTix.Close()
-            Case "Btn_ReBackup_OK" : WelviTix.Log_Add("系統", "還原備份系統登出") : WelviTix.SetBackupCloseMode() : WelviTix.Close()
+            Case "Btn_Exit_System_OK" : WelviTix.Log_Add("系統", "關閉系統設定備份", False, False) : WelviTix.Close()
+            Case "Btn_ReBackup_OK" : WelviTix.Log_Add("系統", "還原備份系統登出", False, False) : WelviTix.SetBackupCloseMode() : WelviTix.Close()
             Case "Btn_Update_Group_OK"
                 With WelviTix
                     .UpdateGroupData(True)
@@ -90,7 +90,7 @@ Partial Public Class CTActionCenter2
         CloseFrom(True)                       ' 關閉所有開啟視窗
     End Sub
 
-    Private Sub Btn_Start_Monitor_Cancel_Click(sender As Object, e As EventArgs) Handles Btn_Del_Client_Cancel.Click
+    Private Sub Btn_Start_Monitor_Cancel_Click(sender As Object, e As EventArgs) Handles Btn_Del_Client_Cancel.Click, Btn_Start_Monitor_Cancel.Click, Btn_Deadline_Cancel.Click, Bnt_Del_Report_Cancel.Click, Btn_Del_Group_Cancel.Click, Btn_Add_Strategy_Cancel.Click, Btn_Del_Strategy_Cancel.Click, Btn_Edit_Strategy_Cancel.Click, Btn_Cancel_Strategy_Cancel.Click, Btn_Create_Group_Cancel.Click, Btn_Add_Group_Cancel.Click, Btn_Exit_System_Cancel.Click, Btn_ReBackup_Cancel.Click, Btn_EditModule_Cancel.Click, Btn_Update_Group_Cancel.Click, Btn_Log_ProblemUpload_Cancel.Click, Btn_OnlineUpdate_Cancel.Click, Btn_Device_Del_Cancel.Click, Btn_TradSwitch_Cancel.Click, Btn_Device_Exit_Cancel.Click, Btn_GPview_SetStop_Cancel.Click, Btn_NotConnect_OK.Click, Btn_DeviceUsing_OK.Click, Lab_Device_LimitQty_OK.Click
         Dim ActiveBTN = CType(sender, Guna.UI2.WinForms.Guna2Button)
         Select Case ActiveBTN.Name
             Case "Btn_Start_Monitor_Cancel"                        ' 取消啟動設定動作
@@ -128,7 +128,7 @@ Partial Public Class CTActionCenter2
         End With
     End Sub
 
-    Private Sub Btn_Log_Upload_Cancel_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_Log_Upload_Cancel_Click(sender As Object, e As EventArgs) Handles Btn_Log_Upload_Cancel.Click, Btn_Log_Upload_OK.Click, Btn_Del_Group_OK.Click, Btn_GPview_SetStop_OK.Click
         Dim ActiveBTN = CType(sender, Guna.UI2.WinForms.Guna2Button)
         Select Case ActiveBTN.Name
             Case "Btn_Log_Upload_Cancel"
@@ -181,7 +181,7 @@ Partial Public Class CTActionCenter2
         Return NewMsg
     End Function
 
-    Private Sub Btn_Add_Strategy_OK_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_Add_Strategy_OK_Click(sender As Object, e As EventArgs) Handles Btn_Add_Strategy_OK.Click
         Dim activeBTN = DirectCast(sender, Guna.UI2.WinForms.Guna2Button)
         SetshowProgress(activeBTN.Name, True)                ' 顯示Progress
         ' Queued so this click handler returns before the save starts. AddStrategyCompleted hides
@@ -194,7 +194,7 @@ Partial Public Class CTActionCenter2
         CloseFrom(True)
     End Sub
 
-    Private Sub Btn_Del_Strategy_OK_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_Del_Strategy_OK_Click(sender As Object, e As EventArgs) Handles Btn_Del_Strategy_OK.Click
         Dim activeBTN = DirectCast(sender, Guna.UI2.WinForms.Guna2Button)
         SetshowProgress(activeBTN.Name, True)                ' 顯示Progress
         ' Queued like the add case. DelStrategyCompleted hides the progress and closes the dialog.
@@ -206,7 +206,7 @@ Partial Public Class CTActionCenter2
         CloseFrom(True)
     End Sub
 
-    Private Sub Btn_Cancel_Strategy_OK_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_Cancel_Strategy_OK_Click(sender As Object, e As EventArgs) Handles Btn_Cancel_Strategy_OK.Click
         Dim activeBTN = DirectCast(sender, Guna.UI2.WinForms.Guna2Button)
         SetshowProgress(activeBTN.Name, True)                ' 顯示Progress
         ' aGroupName and aMsg are read when the queued call runs, not when the button is clicked.

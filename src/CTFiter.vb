@@ -118,7 +118,7 @@ Partial Public Class CTFiter
     End Property
 
 
-    Private Sub Btn_Sort_Strategy_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_Sort_Strategy_Click(sender As Object, e As EventArgs) Handles Btn_Sort_Strategy.Click, Btn_Sort_Reverse.Click, Btn_Sort_Max.Click, Btn_Sort_OrderQty.Click, Btn_Sort_Weights.Click, Btn_Sort_OrderProfit.Click, Btn_Sort_WinRatio.Click, Btn_Sort_WinLossRatio.Click, Btn_Sort_Ex.Click, Btn_Sort_Kelly.Click, Btn_Sort_Risk.Click, Btn_Sort_Ev.Click, Btn_Sort_Profit.Click, Btn_Sort_DD.Click, Btn_Sort_MDD.Click, Btn_Sort_RDD.Click, Btn_Sort_Eva1.Click, Btn_Sort_Eva2.Click, Btn_Sort_Eva3.Click, Btn_Sort_Eva4.Click, Btn_Sort_Eva5.Click, Btn_Sort_Eva6.Click, Btn_Sort_Eva7.Click, Btn_Sort_Eva8.Click, Btn_Sort_Eva9.Click, Btn_Sort_Eva10.Click
         Dim DB As Guna.UI2.WinForms.Guna2Button
 
         DB = sender
@@ -158,7 +158,7 @@ Partial Public Class CTFiter
 
     End Function
 
-    Private Sub Btn_Show_Symb_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_Show_Symb_Click(sender As Object, e As EventArgs) Handles Btn_Show_Symb.Click, Btn_Show_Strategy.Click, Btn_Show_OnOff.Click, Btn_Show_Reverse.Click, Btn_Show_Max.Click, Btn_Show_Weights.Click, Btn_Show_OrderQty.Click, Btn_Show_EntryDay.Click, Btn_Show_AvgPrice.Click, Btn_Show_OrderProfit.Click, Btn_Show_WinRatio.Click, Btn_Show_WinLossRatio.Click, Btn_Show_Ex.Click, Btn_Show_Kelly.Click, Btn_Show_Risk.Click, Btn_Show_Ev.Click, Btn_Show_Profit.Click, Btn_Show_DD.Click, Btn_Show_MDD.Click, Btn_Show_RDD.Click, Btn_Show_Eva1.Click, Btn_Show_Eva2.Click, Btn_Show_Eva3.Click, Btn_Show_Eva4.Click, Btn_Show_Eva5.Click, Btn_Show_Eva6.Click, Btn_Show_Eva7.Click, Btn_Show_Eva8.Click, Btn_Show_Eva9.Click, Btn_Show_Eva10.Click
         Dim DB As Guna.UI2.WinForms.Guna2Button
         DB = sender
         ' The control's Name, not its text, tells SetShowHide which column to show or hide, so
@@ -173,7 +173,7 @@ Partial Public Class CTFiter
     ''' exactly "Btn_OK" saves the names and visibility. The form is hidden before saving and closed
     ''' last.
     ''' </summary>
-    Private Sub Btn_Cancel_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_Cancel_Click(sender As Object, e As EventArgs) Handles Btn_OK.Click, Btn_Cancel.Click
         Dim uu As Guna.UI2.WinForms.Guna2Button = sender
         CloseFrom(True)
         Select Case uu.Name
@@ -269,7 +269,7 @@ Partial Public Class CTFiter
     End Sub
 
 
-    Private Sub ImgBtn_Arrow1_Click(sender As Object, e As EventArgs)
+    Private Sub ImgBtn_Arrow1_Click(sender As Object, e As EventArgs) Handles ImgBtn_Arrow1.Click
 
         ' The arrow flips its own Checked on each click. Checked True expands the form.
         ImgBtn_Arrow1.Checked = Not ImgBtn_Arrow1.Checked
@@ -287,7 +287,7 @@ Partial Public Class CTFiter
 
     End Sub
 
-    Private Sub Guna2Panel1_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub Guna2Panel1_MouseDown(sender As Object, e As MouseEventArgs) Handles Guna2Panel1.MouseDown
         ' Pressing the mouse on this panel raises the main strategy window.
         WelviTix.BringToFront()
     End Sub

@@ -224,7 +224,7 @@ Partial Public Class WelviTix
 
     End Sub
 
-    Private Sub Btn_Group_Update_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_Group_Update_Click(sender As Object, e As EventArgs) Handles Btn_Group_Update.Click
         CTActionCenter2.SetActionCenter("群組更新", "", "")
     End Sub
 
@@ -472,7 +472,7 @@ Partial Public Class WelviTix
 
 #End Region
 
-    Private Sub Btn_AddGroupList_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_AddGroupList_Click(sender As Object, e As EventArgs) Handles Btn_AddGroupList.Click
         Dim btn As Guna2CircleButton = sender
         Select Case btn.Name
             Case "Btn_AddGroupList"
@@ -480,13 +480,13 @@ Partial Public Class WelviTix
         End Select
     End Sub
 
-    Private Sub ImgBtn_GroupArrow_Click(sender As Object, e As EventArgs)
+    Private Sub ImgBtn_GroupArrow_Click(sender As Object, e As EventArgs) Handles ImgBtn_GroupArrow.Click
         ImgBtn_GroupArrow.Checked = If(ImgBtn_GroupArrow.Checked = True, False, True)
         ' 333 is the expanded height and 206 the collapsed one.
         pnGroup_Top.Height = If(ImgBtn_GroupArrow.Checked = True, 333, 206)
     End Sub
 
-    Private Sub Guna2ImageButton5_Click(sender As Object, e As EventArgs)
+    Private Sub Guna2ImageButton5_Click(sender As Object, e As EventArgs) Handles Guna2ImageButton5.Click
         SetGoStrategyPage()
     End Sub
 

@@ -89,10 +89,10 @@ Partial Public Class WelviTix
         End If
     End Sub
 
-    Private Sub FlowLayoutPanel_Group_DragEnter(sender As Object, e As DragEventArgs)
+    Private Sub FlowLayoutPanel_Group_DragEnter(sender As Object, e As DragEventArgs) Handles FlowLayoutPanel_Group.DragEnter
         e.Effect = DragDropEffects.All
     End Sub
-    Private Sub FlowLayoutPanel_Group_DragDrop(sender As Object, e As DragEventArgs)
+    Private Sub FlowLayoutPanel_Group_DragDrop(sender As Object, e As DragEventArgs) Handles FlowLayoutPanel_Group.DragDrop
 
         ' The drag payload must be a DropControl.
         Dim CBX As Control = (TryCast(e.Data.GetData(GetType(DropControl)), DropControl)).Control
@@ -112,6 +112,7 @@ Partial Public Class WelviTix
                         GP.Location = New Point(Me.PointToClient(New Point(e.X, e.Y)).X - FlowLayoutPanel_Group.Location.X, Me.PointToClient(New Point(e.X, e.Y)).Y - FlowLayoutPanel_Group.Location.Y)
                         Dim GPp As Guna2Panel = DirectCast(GP, Guna2Panel)
                         AddHandler GPp.MouseDown, AddressOf C_MouseDown
+                        AddHandler GPp.MouseMove, AddressOf C_MouseMove
                     End With
                 End If
             Next
@@ -140,7 +141,7 @@ Partial Public Class WelviTix
         End If
     End Sub
 
-    Private Sub DataGridView_Group_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub DataGridView_Group_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView_Group.CellContentClick
         Try
 
             If e.RowIndex >= 0 Then
@@ -228,7 +229,7 @@ Partial Public Class WelviTix
         End Try
     End Sub
 
-    Private Sub Btn_Group_SelectAll_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_Group_SelectAll_Click(sender As Object, e As EventArgs) Handles Btn_Group_SelectAll.Click
         ' The label text sets the mode: "選取" selects every group, and any other text releases the
         ' selection.
         Select Case Lab_Group_SelectQty.Text = "選取"
@@ -240,7 +241,7 @@ Partial Public Class WelviTix
 
         End Select
     End Sub
-    Private Sub Btn_Group_Filter_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_Group_Filter_Click(sender As Object, e As EventArgs) Handles Btn_Group_Filter.Click
         Dim BTN As Guna2CircleButton = DirectCast(sender, Guna2CircleButton)
         Select Case BTN.Name
             Case "Btn_Group_Filter"

@@ -3,7 +3,6 @@ Imports Telegram.Bot
 Imports System.Net.Mail
 Imports LiveCharts
 Imports LiveCharts.Wpf
-Imports Telegram.Bot.Types
 Imports Telegram.Bot.Types.Enums
 Imports System.Net.Http
 
@@ -85,7 +84,7 @@ Partial Public Class WelviTix
         Return If(value > 0, "+", "") & value
     End Function
 
-    Private Sub Btn_Chart2_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_Chart2_Click(sender As Object, e As EventArgs) Handles Btn_Chart1.Click, Btn_Chart2.Click, Btn_Monitor1.Click
         Dim BT As Guna.UI2.WinForms.Guna2CircleButton = CType(sender, Guna.UI2.WinForms.Guna2CircleButton)
         ' This is a shared handler for the three circle buttons, keyed on the control name, so a
         ' renamed button stops toggling its panel.
@@ -111,7 +110,7 @@ Partial Public Class WelviTix
         End Select
     End Sub
 
-    Private Sub Btn_Monitor_On_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_Monitor_On_Click(sender As Object, e As EventArgs) Handles Btn_Monitor_On.Click, Btn_Monitor_Off.Click, Btn_Monitor_Stop.Click, Btn_Monitor_Reverse.Click
         Dim BT As Guna.UI2.WinForms.Guna2Button = CType(sender, Guna.UI2.WinForms.Guna2Button)
         With DataGridView_Monitor1
             Select Case BT.Name
@@ -131,7 +130,7 @@ Partial Public Class WelviTix
         End With
     End Sub
 
-    Private Sub Btn_Chart1_On_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_Chart1_On_Click(sender As Object, e As EventArgs) Handles Btn_Chart1_On.Click, Btn_Chart1_Off.Click, Btn_Chart1_Stop.Click, Btn_Chart1_Reverse.Click, Btn_Chart1_Order.Click
         Dim BT As Guna.UI2.WinForms.Guna2Button = CType(sender, Guna.UI2.WinForms.Guna2Button)
         Select Case BT.Name
             Case "Btn_Chart1_On"
@@ -150,7 +149,7 @@ Partial Public Class WelviTix
         Call SetUpdateChart(1)
     End Sub
 
-    Private Sub Btn_Chart2_On_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_Chart2_On_Click(sender As Object, e As EventArgs) Handles Btn_Chart2_On.Click, Btn_Chart2_Off.Click, Btn_Chart2_Stop.Click, Btn_Chart2_Reverse.Click, Btn_Chart2_Order.Click
         Dim BT As Guna.UI2.WinForms.Guna2Button = CType(sender, Guna.UI2.WinForms.Guna2Button)
         Select Case BT.Name
             Case "Btn_Chart2_On"

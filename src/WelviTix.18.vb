@@ -164,7 +164,7 @@ Partial Public Class WelviTix
             Log_Add("異常", "更新新物件_下單機關閉元件，" & ex.Message, True, True)
         End Try
     End Sub
-    Private Sub Btn_Add_Device_Click_1(sender As Object, e As EventArgs)
+    Private Sub Btn_Add_Device_Click_1(sender As Object, e As EventArgs) Handles Btn_Add_Device.Click, Btn_Divece_Reset.Click
         Dim Btn As Guna.UI2.WinForms.Guna2GradientButton = sender
         Select Case Btn.Name
             ' Reset and add share this handler. Reset only sends a message and skips the licence

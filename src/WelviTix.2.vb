@@ -171,7 +171,7 @@ Partial Public Class WelviTix
         End With
     End Sub
     Friend WithEvents Timer_GetDevieOrder As Timer
-    Private Sub Timer_GetDevieOrder_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer_GetDevieOrder_Tick(sender As Object, e As EventArgs) Handles Timer_GetDevieOrder.Tick
         Timer_GetDevieOrder.Stop()
         SendReturnMsg("設備部位")
 

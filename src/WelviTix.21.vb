@@ -231,7 +231,7 @@ Partial Public Class WelviTix
 
 
     End Sub
-    Private Sub Btn_Log_ALL_Click(sender As Object, e As EventArgs) Handles Btn_Log_ClientSub.Click, Btn_Log_Apply.Click
+    Private Sub Btn_Log_ALL_Click(sender As Object, e As EventArgs) Handles Btn_Log_ClientSub.Click, Btn_Log_Apply.Click, Btn_Log_ALL.Click, Btn_Log_System.Click, Btn_Log_Strategy.Click, Btn_Log_Group.Click, Btn_Log_Error.Click
         Dim btn As Guna.UI2.WinForms.Guna2Button
         btn = CType(sender, Guna.UI2.WinForms.Guna2Button)
 
@@ -425,7 +425,7 @@ Partial Public Class WelviTix
 
         End Try
     End Sub
-    Private Sub DateTimePicker_Log_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub DateTimePicker_Log_ValueChanged(sender As Object, e As EventArgs) Handles DateTimePicker_Log.ValueChanged
         ' Changes made while the form is still loading are ignored.
         If Not ShownStatus Then Exit Sub '為登入完成顯示TClient後才執行
         ' A past date loads that day's file into dt_Log2 and shows it through the filter source.
@@ -447,11 +447,11 @@ Partial Public Class WelviTix
     Public Sub SetLogNormal()
         DataGridView_Logs.DataSource = BindingSource_Log
     End Sub
-    Private Sub Btn_LogUpload_Click_1(sender As Object, e As EventArgs)
+    Private Sub Btn_LogUpload_Click_1(sender As Object, e As EventArgs) Handles Btn_LogUpload.Click
         CTActionCenter2.SetActionCenter("日誌上傳", "", "")
     End Sub
 
-    Private Sub DataGridView_Logs_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub DataGridView_Logs_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView_Logs.CellContentDoubleClick
         Try
 
             With DataGridView_Logs

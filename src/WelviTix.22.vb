@@ -84,7 +84,7 @@ Partial Public Class WelviTix
             Log_Add("異常", "版本更新狀態戳記，" & ex.Message, True, True)
         End Try
     End Sub
-    Private Sub Btn_OnlineUpdate_Click_1(sender As Object, e As EventArgs)
+    Private Sub Btn_OnlineUpdate_Click_1(sender As Object, e As EventArgs) Handles Btn_OnlineUpdate.Click
         CTActionCenter2.SetActionCenter("軟體更新", "", "")
     End Sub
     Sub UpdatetOnline()
@@ -312,7 +312,7 @@ Partial Public Class WelviTix
         End Try
     End Sub
 
-    Private Sub Lab_Title_Click(sender As Object, e As EventArgs)
+    Private Sub Lab_Title_Click(sender As Object, e As EventArgs) Handles Lab_Title.Click
 
     End Sub
 

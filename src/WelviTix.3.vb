@@ -304,7 +304,7 @@ Partial Public Class WelviTix
         End Try
     End Sub
 
-    Private Sub Btn_Close_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_Close_Click(sender As Object, e As EventArgs) Handles Btn_ShortCut.Click
         Dim btn As Guna.UI2.WinForms.Guna2CircleButton = CType(sender, Guna.UI2.WinForms.Guna2CircleButton)
         Select Case btn.Name
             Case "Btn_ShortCut"
@@ -322,7 +322,7 @@ Partial Public Class WelviTix
         End Select
     End Sub
 
-    Private Sub Btn_Close_MouseUp(sender As Object, e As MouseEventArgs)
+    Private Sub Btn_Close_MouseUp(sender As Object, e As MouseEventArgs) Handles Btn_Close.MouseUp
         ' The left button opens the exit panel; any other button minimises the window.
         If e.Button = MouseButtons.Left Then
             SetExit()
@@ -347,7 +347,7 @@ Partial Public Class WelviTix
         End With
     End Sub
 
-    Private Sub Btn_Facebook_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_Facebook_Click(sender As Object, e As EventArgs) Handles Btn_Facebook.Click, Btn_Youtube.Click, Btn_Line.Click, Btn_Telegram.Click
         Dim btn As Guna.UI2.WinForms.Guna2Button = CType(sender, Guna.UI2.WinForms.Guna2Button)
         Select Case btn.Name
             Case "Btn_Facebook"

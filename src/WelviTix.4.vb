@@ -92,7 +92,7 @@ Partial Public Class WelviTix
     Friend WithEvents Btn_Group_Update As Guna.UI2.WinForms.Guna2GradientButton
     Friend WithEvents Page_Client As System.Windows.Forms.TabPage
 
-    Private Sub Btn_Dashboard_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_Dashboard_Click(sender As Object, e As EventArgs) Handles Btn_Orders.Click
         Dim CtrlName As Guna.UI2.WinForms.Guna2Button = CType(sender, Guna.UI2.WinForms.Guna2Button)
         Select Case CtrlName.Name
 
@@ -106,7 +106,7 @@ Partial Public Class WelviTix
     End Sub
 
 
-    Private Sub ImgBtn_Arrow1_Click(sender As Object, e As EventArgs)
+    Private Sub ImgBtn_Arrow1_Click(sender As Object, e As EventArgs) Handles ImgBtn_Arrow3.Click
         Dim Ctrlname As Guna.UI2.WinForms.Guna2ImageButton = CType(sender, Guna.UI2.WinForms.Guna2ImageButton)
         Select Case Ctrlname.Name
             Case "ImgBtn_Arrow1"
@@ -159,11 +159,11 @@ Partial Public Class WelviTix
         End Select
     End Sub
 
-    Private Sub Btn_Dashboard_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btn_Dashboard_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Btn_Orders.MouseMove
         Dim CtrlName As Guna.UI2.WinForms.Guna2Button = CType(sender, Guna.UI2.WinForms.Guna2Button)
         SetArrowColor(CtrlName.Name, True)
     End Sub
-    Private Sub Btn_Dashboard_MouseLeave(sender As Object, e As System.EventArgs)
+    Private Sub Btn_Dashboard_MouseLeave(sender As Object, e As System.EventArgs) Handles Btn_Orders.MouseLeave
         Dim CtrlName As Guna.UI2.WinForms.Guna2Button = CType(sender, Guna.UI2.WinForms.Guna2Button)
         SetArrowColor(CtrlName.Name, False)
     End Sub
@@ -177,7 +177,7 @@ Partial Public Class WelviTix
     End Sub
 
 
-    Private Sub Btn_Monitor_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_Monitor_Click(sender As Object, e As EventArgs) Handles Btn_Monitor.Click, Btn_Client.Click, Btn_ST_List.Click, Btn_ST_Group.Click, Btn_Od_System.Click, Btn_Od_Signal.Click, Btn_Logs.Click, Btn_Setup.Click, Btn_Version.Click
         Dim CtrlName As Guna.UI2.WinForms.Guna2Button = CType(sender, Guna.UI2.WinForms.Guna2Button)
         ' SetDelSelect clears every listed menu button before the sender is checked, so only the
         ' sender stays highlighted among them.
@@ -295,7 +295,7 @@ Partial Public Class WelviTix
 
 #Region "背景執行CheckRuning" '暫用worker，否則會卡住主線程
 
-    Private Sub Timer_Runing_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer_Runing_Tick(sender As Object, e As EventArgs) Handles Timer_Runing.Tick
         Runing()
     End Sub
     Dim BackgroundWorkerStatus As Boolean
@@ -316,10 +316,10 @@ Partial Public Class WelviTix
         End Select
     End Sub
     Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
-    Private Sub BackgroundWorker1_DoWork(sender As Object, e As DoWorkEventArgs)
+    Private Sub BackgroundWorker1_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         BackgroundWorker_Run1()
     End Sub
-    Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         If (e.Cancelled = True) Or BackgroundWorkerStatus = False Then Return '背景執行緒被取消
         ' Restarting from the completed event makes one pass follow another, and each pass ends
         ' with its own sleep, so this is the polling loop. Returning early, on cancel or a False

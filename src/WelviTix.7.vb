@@ -275,7 +275,7 @@ Partial Public Class WelviTix
     End Sub
 
     '要進行的工作
-    Private Sub BackgroundWorker_DelStrategy_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub BackgroundWorker_DelStrategy_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker_DelStrategy.DoWork
         Try
             Dim SelewelviTixData() As DataRow
             Dim rowscnt As Integer = 0
@@ -297,13 +297,13 @@ Partial Public Class WelviTix
     End Sub
 
     '進度改變
-    Private Sub BackgroundWorker_DelStrategy_ProgressChanged(sender As Object, e As System.ComponentModel.ProgressChangedEventArgs)
+    Private Sub BackgroundWorker_DelStrategy_ProgressChanged(sender As Object, e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker_DelStrategy.ProgressChanged
         CTActionCenter2.ProgressBar.Value = e.ProgressPercentage '比例
         CTActionCenter2.LabProgress_DelStrategy.Text = e.ProgressPercentage & "%" '比例
     End Sub
 
     '工作完成
-    Private Sub BackgroundWorker_DelStrategy_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    Private Sub BackgroundWorker_DelStrategy_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker_DelStrategy.RunWorkerCompleted
         ' Deletion runs here, after the progress display, and before the completion notice.
         SetListDelete()
         CTActionCenter2.DelStrategyCompleted()
@@ -344,7 +344,7 @@ Partial Public Class WelviTix
     End Sub
 
     '要進行的工作
-    Private Sub BackgroundWorker_CancelStrategy_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub BackgroundWorker_CancelStrategy_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker_CancelStrategy.DoWork
         Try
             ' Strategy names are comma-separated; names not found in the table are skipped.
             Dim SView() As String = UnbindStaring.Split(",") ''使用,分割字串
@@ -376,13 +376,13 @@ Partial Public Class WelviTix
     End Sub
 
     '進度改變
-    Private Sub BackgroundWorker_CancelStrategy_ProgressChanged(sender As Object, e As System.ComponentModel.ProgressChangedEventArgs)
+    Private Sub BackgroundWorker_CancelStrategy_ProgressChanged(sender As Object, e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker_CancelStrategy.ProgressChanged
         CTActionCenter2.ProgressBar.Value = e.ProgressPercentage '比例
         CTActionCenter2.LabProgress_CancelStrategy.Text = e.ProgressPercentage & "%" '比例
     End Sub
 
     '工作完成
-    Private Sub BackgroundWorker_CancelStrategy_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    Private Sub BackgroundWorker_CancelStrategy_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker_CancelStrategy.RunWorkerCompleted
         ' The data and group update run before the completion notice, status text and backup.
         SetUnbindStrategy()
         CTActionCenter2.CancelStrategyCompleted()

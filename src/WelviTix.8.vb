@@ -90,7 +90,7 @@ Partial Public Class WelviTix
         End Try
     End Sub
 
-    Private Sub MaterialSwitch1_Click(sender As Object, e As EventArgs)
+    Private Sub MaterialSwitch1_Click(sender As Object, e As EventArgs) Handles MaterialSwitch1.Click
         SetDenseTable(CType(MaterialSwitch1, CheckBox).Checked)
     End Sub
 
@@ -98,7 +98,7 @@ Partial Public Class WelviTix
     ''' Only clicks in column 0 toggle selection. Any error, such as RowIndex -1 from a header
     ''' click, is caught and ignored.
     ''' </summary>
-    Private Sub DataGridView_List_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub DataGridView_List_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView_List.CellContentClick
         Try
             Select Case True
                 Case e.ColumnIndex = 0
@@ -131,12 +131,12 @@ Partial Public Class WelviTix
         End Try
     End Sub
 
-    Private Sub DataGridView_List_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub DataGridView_List_KeyDown(sender As Object, e As KeyEventArgs) Handles DataGridView_List.KeyDown
         ' Modifiers must equal Control exactly, so Ctrl+Shift does not set the flag.
         If e.Modifiers = Keys.Control Then CtrlStatus = True
     End Sub
 
-    Private Sub DataGridView_List_KeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub DataGridView_List_KeyUp(sender As Object, e As KeyEventArgs) Handles DataGridView_List.KeyUp
         ' When Ctrl itself is released, KeyCode is ControlKey and Modifiers no longer includes
         ' Control, so both tests are needed.
         If e.Modifiers = Keys.Control Or e.KeyCode = Keys.ControlKey Then CtrlStatus = False
@@ -146,7 +146,7 @@ Partial Public Class WelviTix
     ''' One handler serves several buttons and dispatches on the sender's Name. A label text of 選取
     ''' is treated as no current selection.
     ''' </summary>
-    Private Sub Btn_List_Filter_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_List_Filter_Click(sender As Object, e As EventArgs) Handles Btn_List_Filter.Click, Btn_List_CheckAll.Click, Btn_List_Delete.Click, Btn_List_AddGroup.Click
         With CType(sender, Guna.UI2.WinForms.Guna2CircleButton)
             Select Case .Name
                 Case "Btn_List_Filter"
@@ -184,7 +184,7 @@ Partial Public Class WelviTix
     ''' With a selection, the button clears it. With search text, it clears first so that only the
     ''' filtered rows end up selected.
     ''' </summary>
-    Private Sub Btn_List_SelectAll_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_List_SelectAll_Click(sender As Object, e As EventArgs) Handles Btn_List_SelectAll.Click
         Select Case True
             Case Lab_List_SelectQty.Text <> "選取"
                 SetSelectRelease()
@@ -198,7 +198,7 @@ Partial Public Class WelviTix
         End Select
     End Sub
 
-    Private Sub Btn_Add_StrategyList_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_Add_StrategyList_Click(sender As Object, e As EventArgs) Handles Btn_Add_StrategyList.Click, Btn_Update_StrategyList.Click
         With CType(sender, Guna.UI2.WinForms.Guna2GradientButton)
             Select Case .Name
                 Case "Btn_Add_StrategyList"

@@ -15,7 +15,7 @@ Partial Public Class WelviTix
     ''' </summary>
     Dim TextXML_Group As String
 
-    Private Sub DataGridView_List_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs)
+    Private Sub DataGridView_List_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles DataGridView_List.CellFormatting
         Try
             ' Cell 4 of the row holds the product name, which keys the setting
             ' "<product>_SetOnOff".
@@ -106,7 +106,7 @@ Partial Public Class WelviTix
 
     End Function
 
-    Private Sub Guna2GroupBox_StratetyList_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) '取消前一筆選單紀錄
+    Private Sub Guna2GroupBox_StratetyList_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Guna2GroupBox_StratetyList.MouseDown '取消前一筆選單紀錄
         DataGridView_List.ClearSelection()
     End Sub
 

@@ -60,6 +60,8 @@ Partial Public Class WelviTix
         _pos = Nothing
         PointLabel = Function(chartPoint) String.Format("{0} ({1:P})", chartPoint.Y, chartPoint.Participation)
         LogItem = ""
+        AddHandler Application.ThreadException, AddressOf Application_ThreadeException
+        AddHandler AppDomain.CurrentDomain.UnhandledException, AddressOf CurrentDomain_UnhandledException
         InitializeComponent()
     End Sub
 
@@ -222,46 +224,46 @@ Partial Public Class WelviTix
         Guna2HScrollBar_Setup.VerticalScroll.Maximum = FlowLayoutPanel_Setup.VerticalScroll.Maximum
     End Sub
 
-    Private Sub DataGridView_Monitor1_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DataGridView_Monitor1_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataGridView_Monitor1.Resize
         If vScrollHelper_Monitor1 IsNot Nothing Then
             vScrollHelper_Monitor1.UpdateScrollBar()
         End If
     End Sub
 
-    Private Sub Guna2Panel_MonitorList_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Guna2Panel_MonitorList_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Guna2Panel_MonitorList.Resize
         If vScrollHelper_Monitor1 IsNot Nothing Then
             vScrollHelper_Monitor1.UpdateScrollBar()
         End If
     End Sub
 
-    Private Sub DataGridView_Monitor2_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DataGridView_Monitor2_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataGridView_Monitor2.Resize
         If vScrollHelper_monitor2 IsNot Nothing Then
             vScrollHelper_monitor2.UpdateScrollBar()
         End If
     End Sub
 
-    Private Sub Guna2Panel_Chart2List_Resize(sender As Object, e As EventArgs)
+    Private Sub Guna2Panel_Chart2List_Resize(sender As Object, e As EventArgs) Handles Guna2Panel_Chart2List.Resize
         If vScrollHelper_monitor2 IsNot Nothing Then
             vScrollHelper_monitor2.UpdateScrollBar()
         End If
     End Sub
-    Private Sub Chart2_Resize(sender As Object, e As EventArgs)
+    Private Sub Chart2_Resize(sender As Object, e As EventArgs) Handles Chart2.Resize
         If vScrollHelper_monitor2 IsNot Nothing Then
             vScrollHelper_monitor2.UpdateScrollBar()
         End If
     End Sub
-    Private Sub FlowLayoutPanel_Price_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FlowLayoutPanel_Price_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FlowLayoutPanel_Price.Resize
         If vScrollHelper_GroupInfo IsNot Nothing Then
             vScrollHelper_GroupInfo.UpdateScrollBar()
         End If
     End Sub
 
-    Private Sub FlowLayoutPanel_Account_Resize(sender As Object, e As EventArgs)
+    Private Sub FlowLayoutPanel_Account_Resize(sender As Object, e As EventArgs) Handles FlowLayoutPanel_Account.Resize
         If vScrollHelper_Account IsNot Nothing Then
             vScrollHelper_Account.UpdateScrollBar()
         End If
     End Sub
-    Private Sub PnAccountHome_Resize(sender As Object, e As EventArgs)
+    Private Sub PnAccountHome_Resize(sender As Object, e As EventArgs) Handles PnAccountHome.Resize
         If vScrollHelper_Account IsNot Nothing Then
             vScrollHelper_Account.UpdateScrollBar()
         End If
@@ -280,7 +282,7 @@ Partial Public Class WelviTix
             vScrollHelper_Client.UpdateScrollBar()
         End If
     End Sub
-    Private Sub DataGridView_List_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DataGridView_List_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataGridView_List.Resize
         If vScrollHelper_List IsNot Nothing Then
             vScrollHelper_List.UpdateScrollBar()
         End If
@@ -289,26 +291,26 @@ Partial Public Class WelviTix
         End If
     End Sub
 
-    Private Sub Guna2GroupBox_StratetyList_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Guna2GroupBox_StratetyList_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Guna2GroupBox_StratetyList.Resize
         If vScrollHelper_List IsNot Nothing Then
             vScrollHelper_List.UpdateScrollBar()
         End If
 
     End Sub
 
-    Private Sub FlowLayoutPanel_Group_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FlowLayoutPanel_Group_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FlowLayoutPanel_Group.Resize
         If vScrollHelper_Price IsNot Nothing Then
             vScrollHelper_Price.UpdateScrollBar()
         End If
     End Sub
 
-    Private Sub FlowLayoutPanel_Symb_Resize(sender As Object, e As EventArgs)
+    Private Sub FlowLayoutPanel_Symb_Resize(sender As Object, e As EventArgs) Handles FlowLayoutPanel_Symb.Resize
         If vScrollHelper_Symb IsNot Nothing Then
             vScrollHelper_Symb.UpdateScrollBar()
         End If
     End Sub
 
-    Private Sub DataGridView_Group_Resize(sender As Object, e As EventArgs)
+    Private Sub DataGridView_Group_Resize(sender As Object, e As EventArgs) Handles DataGridView_Group.Resize
         If vScrollHelper_Group IsNot Nothing Then
             vScrollHelper_Group.UpdateScrollBar()
         End If
@@ -318,18 +320,18 @@ Partial Public Class WelviTix
 
     End Sub
 
-    Private Sub Guna2GroupBox_GroupList_Resize(sender As Object, e As EventArgs)
+    Private Sub Guna2GroupBox_GroupList_Resize(sender As Object, e As EventArgs) Handles Guna2GroupBox_GroupList.Resize
         If vScrollHelper_Group IsNot Nothing Then
             vScrollHelper_Group.UpdateScrollBar()
         End If
     End Sub
-    Private Sub DataGridView_Logs_RowLeave(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub DataGridView_Logs_RowLeave(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView_Logs.RowLeave
         If vScrollHelper_Log IsNot Nothing Then
             vScrollHelper_Log.UpdateScrollBar()
         End If
     End Sub
 
-    Private Sub FlowLayoutPanel_Setup_Resize(sender As Object, e As EventArgs)
+    Private Sub FlowLayoutPanel_Setup_Resize(sender As Object, e As EventArgs) Handles FlowLayoutPanel_Setup.Resize
         If vScrollHelper_Setup IsNot Nothing Then
             vScrollHelper_Setup.UpdateScrollBar()
         End If
@@ -338,7 +340,7 @@ Partial Public Class WelviTix
         End If
     End Sub
 
-    Private Sub Guna2Panel_Setup_Resize(sender As Object, e As EventArgs)
+    Private Sub Guna2Panel_Setup_Resize(sender As Object, e As EventArgs) Handles Guna2Panel_Setup.Resize
         If vScrollHelper_Setup IsNot Nothing Then
             vScrollHelper_Setup.UpdateScrollBar()
         End If
@@ -390,7 +392,7 @@ Partial Public Class WelviTix
     End Sub
 
     ''' <summary> 鎖定APP顯示螢幕 </summary>
-    Private Sub Guna2Panel2_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Guna2Panel2_DoubleClick(sender As Object, e As EventArgs) Handles Guna2Panel2.DoubleClick
         Dim area As Rectangle = Screen.FromPoint(New System.Drawing.Point(Cursor.Position.X, Cursor.Position.Y)).WorkingArea
         Me.Left = area.Left
         Me.Top = area.Top

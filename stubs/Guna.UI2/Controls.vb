@@ -144,6 +144,16 @@ Namespace Guna.UI2.WinForms
             End Set
         End Property
 
+        ''' <summary>A text box can't be transparent: a transparent colour is held, not applied.</summary>
+        Public Overrides Property BackColor As Color
+            Get
+                Return MyBase.BackColor
+            End Get
+            Set(value As Color)
+                If value.A = 255 Then MyBase.BackColor = value
+            End Set
+        End Property
+
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             _placeholder.Visible = Text = ""
             MyBase.OnTextChanged(e)
@@ -177,6 +187,15 @@ Namespace Guna.UI2.WinForms
             Set(value As Color)
                 _fillColor = value
                 If value.A > 0 Then BackColor = value
+            End Set
+        End Property
+
+        Public Overrides Property BackColor As Color
+            Get
+                Return MyBase.BackColor
+            End Get
+            Set(value As Color)
+                If value.A = 255 Then MyBase.BackColor = value
             End Set
         End Property
 

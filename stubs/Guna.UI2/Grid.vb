@@ -149,6 +149,7 @@ Namespace Guna.UI2.WinForms.Helpers
             _panel = panel
             _bar = bar
             _vertical = TypeOf bar Is VScrollBar
+            _panel.AutoScroll = True
             AddHandler _bar.Scroll, AddressOf BarScrolled
             AddHandler _panel.Scroll, Sub() UpdateScrollBar()
             AddHandler _panel.MouseWheel, Sub() UpdateScrollBar()

@@ -69,18 +69,46 @@ Namespace LiveCharts.Wpf
     End Class
 End Namespace
 
+' The series and axes are made on first use: their classes name WPF types, which load only where WPF is.
 Namespace LiveCharts.WinForms
     Public Class CartesianChart
         Inherits Control
 
-        Public Property Series As New SeriesCollection
-        Public ReadOnly Property AxisX As New List(Of Wpf.Axis)
-        Public ReadOnly Property AxisY As New List(Of Wpf.Axis)
+        Private _series As SeriesCollection
+        Private _axisX, _axisY As AxesCollection
+
+        Public Property Series As SeriesCollection
+            Get
+                If _series Is Nothing Then _series = New SeriesCollection
+                Return _series
+            End Get
+            Set(value As SeriesCollection)
+                _series = value
+            End Set
+        End Property
+
+        Public ReadOnly Property AxisX As AxesCollection
+            Get
+                If _axisX Is Nothing Then _axisX = New AxesCollection
+                Return _axisX
+            End Get
+        End Property
+
+        Public ReadOnly Property AxisY As AxesCollection
+            Get
+                If _axisY Is Nothing Then _axisY = New AxesCollection
+                Return _axisY
+            End Get
+        End Property
     End Class
 
     Public Class PieChart
         Inherits Control
 
-        Public Property Series As New SeriesCollection
+        Public Property Series As SeriesCollection
+    End Class
+
+    Public Class AxesCollection
+        Inherits List(Of Wpf.Axis)
     End Class
 End Namespace
