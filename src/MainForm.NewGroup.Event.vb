@@ -300,7 +300,7 @@ Partial Public Class WelviTix
                     ElseIf KeyName = ("GPSortItem_" & GPname) Then
                         If CType(sPanelControl, Guna.UI2.WinForms.Guna2HtmlLabel).Text <> ("排序 : " & SortItem) Then CType(sPanelControl, Guna.UI2.WinForms.Guna2HtmlLabel).Text = "排序 : " & SortItem
                     ElseIf KeyName = ("GPSortType_" & GPname) Then
-                        If CType(sPanelControl, Guna.UI2.WinForms.Guna2HtmlLabel).Text <> ("方式 : " & SortType) Then CType(sPanelControl, Guna.UI2.WinForms.Guna2HtmlLabel).Text = "方式 : " & SortType
+                        If CType(sPanelControl, Guna.UI2.WinForms.Guna2HtmlLabel).Text <> ("方式 : " & If(SortType = "DESC", "由大至小", "由小至大")) Then CType(sPanelControl, Guna.UI2.WinForms.Guna2HtmlLabel).Text = "方式 : " & If(SortType = "DESC", "由大至小", "由小至大")
                     End If
                 Next
                 Exit For

@@ -75,7 +75,7 @@ Partial Public Class WelviTix
         Try
             Dim sumPF As Decimal = 0
             Dim newtable As New DataTable(strategyName)
-            newtable = GetMyreport().Copy()
+            newtable = GetMyreport().Clone()
 
             If My.Computer.FileSystem.FileExists(Application.StartupPath + "/Report/" + strategyName) = True Then
                 newtable.ReadXml(Application.StartupPath + "/Report/" + strategyName)
@@ -109,7 +109,7 @@ Partial Public Class WelviTix
         Try
             Dim reportPath = IO.Path.Combine(Application.StartupPath, "Report", strategyName)
             Dim newtable As DataTable = New DataTable(strategyName)
-            newtable = GetMyreport().Copy()
+            newtable = GetMyreport().Clone()
             If IO.File.Exists(reportPath) Then
                 newtable.ReadXml(reportPath)
             Else
@@ -339,6 +339,7 @@ Partial Public Class WelviTix
         SetSelectLast()
 
         If UseNotify Then
+            SetNoticeAdd(newRows_Log)
             ' BeginInvoke queues these updates to run after the current call finishes, not inline.
             Me.BeginInvoke(Sub()
                                SetNoticeCount()

@@ -88,7 +88,7 @@ Partial Public Class WelviTix
                 ' called.
                 Dim str() As String = myList(I).split(",") '接收中控下來的字串存入到array str()
                 Dim row As DataRow = _dataTable.NewRow
-                row("選取Img") = IMG.ConvertTo(My.Resources.checkbox_blank_line, System.Type.GetType("System.Byte[]"))
+                row("選取Img") = IMG.ConvertTo(If(selectTrue, My.Resources.checkbox_fill, My.Resources.checkbox_blank_line), System.Type.GetType("System.Byte[]"))
                 row("選取") = If(selectTrue, 1, 0)
                 row("商品") = str(0)
                 row("開盤價") = str(1)
@@ -241,12 +241,12 @@ Partial Public Class WelviTix
                 Bder.Append("、反向下單 : " & If(Bdeg = -1, "使用", "關閉"))
                 ' The weight takes WValue only when Weights is set; otherwise it resets to 1.
                 Bdeg = If(Weights = True, WValue, 1)
-                dr("權重") = Bdeg
                 If dr("權重") <> Bdeg Then
                     Bder.Append("、下單權重 : " & dr("權重") & " → " & Bdeg)
                 Else
                     Bder.Append("、下單權重 : " & Bdeg)
                 End If
+                dr("權重") = Bdeg
                 dr.EndEdit()
                 dr.AcceptChanges()
                 Log_Add("策略", "編輯了一個策略【策略名稱 : " & dr("策略") & Bder.ToString & "】", True, False)

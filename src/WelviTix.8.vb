@@ -203,7 +203,7 @@ Partial Public Class WelviTix
             Select Case .Name
                 Case "Btn_Add_StrategyList"
                     SetShowCTAddStrategy()
-                Case "Btn_UpdateStrategyInfo"
+                Case "Btn_Update_StrategyList"
                     ' Runing is called before the strategies are reloaded.
                     Runing()
                     SetReUpdateStrategy()

@@ -221,10 +221,10 @@ Partial Public Class WelviTix
         Dim Fields = My.Settings.Group_FieldHide.Split(",")
         If Fields.Count <> 14 Then Exit Sub
         With DataGridView_Group
-            ' Entries map to grid columns 2, 4-12, 15, 21, 22 and 23 in that order. These are grid
+            ' Entries map to grid columns 3-12, 15, 21, 22 and 23 in that order. These are grid
             ' column indexes, not DataTable columns. Each entry must convert to Boolean, such as
             ' True or False.
-            If .Columns(2).Visible <> Fields(0) Then .Columns(2).Visible = Fields(0) '0
+            If .Columns(3).Visible <> Fields(0) Then .Columns(3).Visible = Fields(0) '0
             If .Columns(4).Visible <> Fields(1) Then .Columns(4).Visible = Fields(1)
             If .Columns(5).Visible <> Fields(2) Then .Columns(5).Visible = Fields(2)
             If .Columns(6).Visible <> Fields(3) Then .Columns(6).Visible = Fields(3)

@@ -253,8 +253,8 @@ Partial Public Class WelviTix
         End If
     End Sub
     Private Sub FlowLayoutPanel_Price_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FlowLayoutPanel_Price.Resize
-        If vScrollHelper_GroupInfo IsNot Nothing Then
-            vScrollHelper_GroupInfo.UpdateScrollBar()
+        If vScrollHelper_Price IsNot Nothing Then
+            vScrollHelper_Price.UpdateScrollBar()
         End If
     End Sub
 
@@ -299,8 +299,8 @@ Partial Public Class WelviTix
     End Sub
 
     Private Sub FlowLayoutPanel_Group_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FlowLayoutPanel_Group.Resize
-        If vScrollHelper_Price IsNot Nothing Then
-            vScrollHelper_Price.UpdateScrollBar()
+        If vScrollHelper_GroupInfo IsNot Nothing Then
+            vScrollHelper_GroupInfo.UpdateScrollBar()
         End If
     End Sub
 
