@@ -23,7 +23,7 @@ Partial Public Class WelviTix
 
     Friend WithEvents FlowLayoutPanel_Price As FlowLayoutPanel
 
-    Dim dt_Profit As DataTable
+    Friend dt_Profit As DataTable
     Private TextXML_Profit As String
 
     Public Sub SetAddNew_Monitor(AddStatus As Boolean, gSymb As String) '群組內異動，置入監控資料

@@ -179,11 +179,11 @@ Partial Public Class WelviTix
     Public Sub SetDelReport(delName As String)
         Try
 
-            If My.Computer.FileSystem.FileExists(Dir + "Report\" + delName + ".txt") Then
-                Kill(Dir + "Report\" + delName + ".txt") 'del TXT(舊績效)
+            If My.Computer.FileSystem.FileExists(Application.StartupPath + "/Report/" + delName + ".txt") Then
+                Kill(Application.StartupPath + "/Report/" + delName + ".txt") 'del TXT(舊績效)
             End If
-            If My.Computer.FileSystem.FileExists(Dir + "Report\" + delName) Then
-                Kill(Dir + "Report\" + delName) 'del XML
+            If My.Computer.FileSystem.FileExists(Application.StartupPath + "/Report/" + delName) Then
+                Kill(Application.StartupPath + "/Report/" + delName) 'del XML
             End If
             SetDelReportDataTable(delName)
         Catch ex As Exception

@@ -46,7 +46,7 @@ Namespace My
         
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Strategy\")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Strategy/")>  _
         Public ReadOnly Property AddStrategy_Path() As String
             Get
                 Return CType(Me("AddStrategy_Path"),String)

@@ -82,7 +82,7 @@ Namespace Guna.UI2.WinForms
         Inherits Component
 
         Private _target As Control
-        Private _text As String = ""
+        Private _text As String = "0"
         Private _visible As Boolean = True
 
         Public Sub New()
