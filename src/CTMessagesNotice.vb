@@ -1,19 +1,9 @@
+''' <summary> 異常通知清單 (日期, 時間, 訊息, DateCode)：與群組通知清單相同，只換標題 </summary>
 Public Class CTMessagesNotice
-    Dim dt_Msg As DataTable
+    Inherits CTMessages
 
-    ''' <summary> 異常通知清單 (日期, 時間, 訊息, DateCode) </summary>
-    Public Sub SetNoticeDB(dt As DataTable)
-        dt_Msg = dt
-        DataGridView_Msg.DataSource = dt_Msg
-    End Sub
-
-    Private Sub Btn_Clear_Click(sender As Object, e As EventArgs) Handles Btn_Clear.Click
-        dt_Msg.Clear()
-        WelviTix.SetNoticeCount()
-        WelviTix.ReturnNoticeCount()
-    End Sub
-
-    Private Sub ImgBtn_Close_Click(sender As Object, e As EventArgs) Handles ImgBtn_Close.Click
-        Hide()
+    Public Sub New()
+        Lab_Title.Text = "異常通知"
+        Name = "CTMessagesNotice"
     End Sub
 End Class

@@ -155,10 +155,10 @@ Partial Public Class WelviTix
                                 ' becomes 0.
                                 Select Case dr.Item("選取") = 0
                                     Case True
-                                        .Rows(e.RowIndex).Cells(0).Value = My.Resources.checkbox_fill
+                                        dr.Item("選取Img") = New ImageConverter().ConvertTo(My.Resources.checkbox_fill, Type.GetType("System.Byte[]"))
                                         dr.Item("選取") = 1
                                     Case False
-                                        .Rows(e.RowIndex).Cells(0).Value = My.Resources.checkbox_blank_line
+                                        dr.Item("選取Img") = New ImageConverter().ConvertTo(My.Resources.checkbox_blank_line, Type.GetType("System.Byte[]"))
                                         dr.Item("選取") = 0
                                 End Select
                                 dr.EndEdit()
@@ -403,7 +403,7 @@ Partial Public Class WelviTix
 
                 .Columns.Add("策略數", Type.GetType("System.Int32"))
                 .Columns.Add("群組數", Type.GetType("System.Int32"))
-                .Columns.Add("最大口數", Type.GetType("System.Int32"))
+                .Columns.Add("最大口數", Type.GetType("System.Decimal"))
                 .Columns.Add("總口數", Type.GetType("System.Decimal"))
                 .Columns.Add("下單口數", Type.GetType("System.Decimal"))
 

@@ -221,7 +221,7 @@ Partial Public Class WelviTix
     Sub ReturnGroupSignal(ByVal PortID As String)
         Dim formatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
         Dim myStream As New MemoryStream
-        formatter.Serialize(myStream, dt_Group)
+        formatter.Serialize(myStream, dt_Group.Copy)            ' a copy: serializing a table (under Mono) replaces its DefaultView, which the grid and its sort use
         Dim buff As Byte() = myStream.GetBuffer()
         myStream.Close()
         SendReturnData(PortID, formatter, buff)
@@ -229,7 +229,7 @@ Partial Public Class WelviTix
     Sub ReturnGroupView(ByVal PortID As String)
         Dim formatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
         Dim myStream As New MemoryStream
-        formatter.Serialize(myStream, _dataTable)
+        formatter.Serialize(myStream, _dataTable.Copy)
         Dim buff As Byte() = myStream.GetBuffer()
         myStream.Close()
         SendReturnData(PortID, formatter, buff)
@@ -372,7 +372,7 @@ Partial Public Class WelviTix
     Sub ReturnClientDate()
         Dim formatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
         Dim myStream As New MemoryStream
-        formatter.Serialize(myStream, dt_Client)
+        formatter.Serialize(myStream, dt_Client.Copy)
         Dim buff As Byte() = myStream.GetBuffer()
         myStream.Close()
         SendReturnData_CRM(formatter, buff)

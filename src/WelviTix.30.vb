@@ -20,9 +20,9 @@ Partial Public Class WelviTix
         SetSelectField_Client()
     End Sub
 
-    '//有選取時刪除訂閱
+    '//有選取時刪除訂閱，未選取時開關排序面板
     Private Sub Btn_Client_Filter_Click(sender As Object, e As EventArgs) Handles Btn_Client_Filter.Click
-        If GetSelectCount_Client() = 0 Then Exit Sub
+        If GetSelectCount_Client() = 0 Then pnClientSort.Visible = Not pnClientSort.Visible : Exit Sub
         SetCloseStartStatus(Btn_Close.Checked, "執行訂閱刪除程序")
         CTActionCenter2.SetActionCenter("訂閱刪除", "", "")
     End Sub

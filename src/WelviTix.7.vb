@@ -410,6 +410,8 @@ Partial Public Class WelviTix
         SetCloseStartStatus(Btn_Close.Checked, "編輯排序顯示程序")
         SetOpacityScreen() '開啟背幕
         With CTFiter
+            .SetBtnHide()
+            .SetBtnName(EvaluationColumn1.HeaderText, EvaluationColumn2.HeaderText, EvaluationColumn3.HeaderText, EvaluationColumn4.HeaderText, EvaluationColumn5.HeaderText, EvaluationColumn6.HeaderText, EvaluationColumn7.HeaderText, EvaluationColumn8.HeaderText, EvaluationColumn9.HeaderText, EvaluationColumn.HeaderText)
             .Opacity = 1
             .TopMost = True
             .Show()

@@ -112,10 +112,10 @@ Partial Public Class WelviTix
                             ' reset to 0.
                             Select Case row.Item("選取") = 0
                                 Case True
-                                    .Rows(e.RowIndex).Cells(0).Value = My.Resources.checkbox_fill
+                                    row.Item("選取Img") = New ImageConverter().ConvertTo(My.Resources.checkbox_fill, Type.GetType("System.Byte[]"))
                                     row.Item("選取") = 1
                                 Case False
-                                    .Rows(e.RowIndex).Cells(0).Value = My.Resources.checkbox_blank_line
+                                    row.Item("選取Img") = New ImageConverter().ConvertTo(My.Resources.checkbox_blank_line, Type.GetType("System.Byte[]"))
                                     row.Item("選取") = 0
                             End Select
                             row.EndEdit()

@@ -29,6 +29,7 @@ Public Class AppFixture
         My.MySettings.Default.Licence_Url = Url & "/licence"
         My.MySettings.Default.Telegram_ApiUrl = Url
         My.MySettings.Default.LineNotify_Url = Url & "/api/notify"
+        My.MySettings.Default("Apply_Port") = FreePort()           ' the WebSocket host, not the fixed 3333
         Dim ready As New ManualResetEventSlim()
         Dim failure As Exception = Nothing
         Dim ui As New Thread(Sub()
@@ -47,7 +48,7 @@ Public Class AppFixture
         ui.IsBackground = True
         ui.Start()
         ready.Wait()
-        If failure IsNot Nothing Then Throw New Exception("the main window did not start", failure)
+        If failure IsNot Nothing Then Dispose() : Throw New Exception("the main window did not start", failure)
     End Sub
 
     ''' <summary>Runs a step on the UI thread and lets queued work (BeginInvoke) run after it.</summary>

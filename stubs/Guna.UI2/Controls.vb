@@ -26,7 +26,7 @@ Namespace Guna.UI2.WinForms
             End Get
             Set(value As Color)
                 _fillColor = value
-                If value.A > 0 Then BackColor = value
+                BackColor = value
             End Set
         End Property
     End Class
@@ -48,7 +48,7 @@ Namespace Guna.UI2.WinForms
             End Get
             Set(value As Color)
                 _fillColor = value
-                If value.A > 0 Then BackColor = value
+                BackColor = value
             End Set
         End Property
     End Class
