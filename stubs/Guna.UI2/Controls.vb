@@ -140,7 +140,7 @@ Namespace Guna.UI2.WinForms
             End Get
             Set(value As Color)
                 _fillColor = value
-                If value.A > 0 Then BackColor = value
+                BackColor = value
             End Set
         End Property
 
@@ -186,7 +186,7 @@ Namespace Guna.UI2.WinForms
             End Get
             Set(value As Color)
                 _fillColor = value
-                If value.A > 0 Then BackColor = value
+                BackColor = value
             End Set
         End Property
 
