@@ -126,6 +126,7 @@ Partial Public Class WelviTix
 
     Private Sub WelviTix_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Try
+            RemoveHandler Me.FormClosing, AddressOf WelviTix_FormClosing ' Mono's Application.Exit raises FormClosing again
             SetClearProtID()
             ResetConnect()
             If BackupMode = False Then

@@ -29,26 +29,39 @@ Public Class AppFixture
         My.MySettings.Default.Licence_Url = Url & "/licence"
         My.MySettings.Default.Telegram_ApiUrl = Url
         My.MySettings.Default.LineNotify_Url = Url & "/api/notify"
-        My.MySettings.Default("Apply_Port") = FreePort()           ' the WebSocket host, not the fixed 3333
-        Dim ready As New ManualResetEventSlim()
         Dim failure As Exception = Nothing
         Dim ui As New Thread(Sub()
-                                 Try
-                                     _Main = My.MyProject.Forms.WelviTix
-                                     _Main.Show()
-                                     Application.DoEvents()
-                                     My.MyProject.Forms.CTLogin.SetLoginOK("專業版", "2099/12/31")
-                                 Catch ex As Exception
-                                     failure = ex
-                                 End Try
-                                 ready.Set()
-                                 If failure Is Nothing Then Application.Run()
+                                 Do
+                                     My.MySettings.Default("Apply_Port") = FreePort()           ' the WebSocket host, not the fixed 3333
+                                     Try
+                                         _Main = My.MyProject.Forms.WelviTix
+                                         _Main.Show()
+                                         Application.DoEvents()
+                                         My.MyProject.Forms.CTLogin.SetLoginOK("專業版", "2099/12/31")
+                                     Catch ex As Exception
+                                         failure = ex
+                                     End Try
+                                     Started.Set()
+                                     If failure IsNot Nothing Then Return
+                                     Application.Run()
+                                     Closed.Set()
+                                 Loop While Restarting.WaitOne()
                              End Sub)
         ui.SetApartmentState(ApartmentState.STA)
         ui.IsBackground = True
         ui.Start()
-        ready.Wait()
+        Started.WaitOne()
         If failure IsNot Nothing Then Dispose() : Throw New Exception("the main window did not start", failure)
+    End Sub
+
+    ''' <summary>Set when the program has closed and its message loop ended.</summary>
+    Public Shared ReadOnly Closed As New AutoResetEvent(False)
+    Private Shared ReadOnly Restarting As New AutoResetEvent(False), Started As New AutoResetEvent(False)
+
+    ''' <summary>After the program closed: its next start, on the same UI thread (Mono's WindowsFormsSynchronizationContext posts to the first one).</summary>
+    Public Shared Sub Restart()
+        Restarting.Set()
+        Started.WaitOne()
     End Sub
 
     ''' <summary>Runs a step on the UI thread and lets queued work (BeginInvoke) run after it.</summary>

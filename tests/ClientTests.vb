@@ -87,7 +87,11 @@ End Class
 ''' <summary>Monitoring is started as the program starts it (which creates the host once) and stopped after each test.</summary>
 Public MustInherit Class HostTestBase
     Implements IDisposable
-    Protected Shared ReadOnly Main As WelviTix = AppFixture.Main
+    Protected Shared ReadOnly Property Main As WelviTix
+        Get
+            Return AppFixture.Main
+        End Get
+    End Property
 
     Public Sub New()
         AppFixture.Run(Sub() My.MyProject.Forms.CTLogout.SetStart(True, ""))

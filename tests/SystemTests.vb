@@ -258,6 +258,20 @@ Public Class SystemStartTests
     End Sub
 
     <Fact>
+    Public Sub ExitSystemClosesOnceAndTheNextStartReloadsTheData()
+        WriteStrategy("T1_EXIT", "T1X")
+        Run(Sub()
+            AddStrategies("T1_EXIT")
+            Forms.CTActionCenter2.SetActionCenter("關閉系統", "", "")
+        End Sub)
+        Main.BeginInvoke(Sub() Forms.CTActionCenter2.Btn_Exit_System_OK.PerformClick())  ' as a click: Run's DoEvents would take the quit
+        Assert.True(Closed.WaitOne(5000))  ' the program ended; a close that re-enters never does
+        Assert.Equal("已登出", WelviTix.GV_GetNamedString(Field(Of String)("UpdateKey"), ""))
+        Restart()
+        Assert.NotNull(Run(Function() StrategyRow("T1_EXIT")))
+    End Sub
+
+    <Fact>
     Public Sub SearchBoxFiltersTheOpenPage()
         WriteStrategy("T1_SA", "T1X")
         WriteStrategy("T1_SB", "T1Y")
