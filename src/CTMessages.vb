@@ -5,6 +5,7 @@ Public Class CTMessages
     Public Sub SetNoticeDB(dt As DataTable)
         dt_Msg = dt
         DataGridView_Msg.DataSource = dt_Msg
+        WelviTix.SetNoticeCount()
     End Sub
 
     Private Sub Btn_Clear_Click(sender As Object, e As EventArgs) Handles Btn_Clear.Click

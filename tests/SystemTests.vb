@@ -345,6 +345,27 @@ Public Class SystemLogTests
     End Sub
 
     <Fact>
+    Public Sub SavedNoticesAreCountedOnTheBadgesWhenLoaded()
+        Dim Files = {AppFixture.Dir & "Log/UserMessage", AppFixture.Dir & "Log/UserMessageNotice"}
+        Run(Sub()
+            With Main
+                Dim Prior = {Field(Of DataTable)("dt_Messages"), Field(Of DataTable)("dt_MessagesNotice")}
+                For i = 0 To 1
+                    Dim Saved As DataTable = Prior(i).Clone()
+                    For r = 1 To 2 - i : Saved.Rows.Add("2026/01/01", "09:00:0" & r, "T12通知" & r, "2026010109000" & r) : Next
+                    Saved.WriteXml(Files(i))
+                Next
+                .SetCreatNoticeTable()                                   ' as Load does at a restart
+                Dim Badges = {.NotificationPaint_Messages, .NotificationPaint_MessagesNotice}.Select(Function(b) b.Text & b.Visible).ToArray()
+                For i = 0 To 1 : Prior(i).WriteXml(Files(i)) : Next      ' the lists as they were
+                .SetCreatNoticeTable()
+                For Each f In Files : File.Delete(f) : Next
+                Assert.Equal({"2True", "1True"}, Badges)
+            End With
+        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TradingErrorLogClosesAllOnConnectedOrderMachines()
         Run(Sub() EnsureHost())
         Dim Machines As Func(Of Integer) = Function() Field(Of DataTable)("dt_OrderMachine").Select("連線='True'").Length
