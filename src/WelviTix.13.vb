@@ -429,6 +429,12 @@ Partial Public Class WelviTix
             ' step, and the error is only logged.
             If My.Computer.FileSystem.FileExists(Application.StartupPath + "/DB/" + TextXML_Monitor) Then dt_Monitor.ReadXml(Application.StartupPath + "/DB/" + TextXML_Monitor)
             BindingSource_Monitor_Strategy.DataSource = dt_Monitor
+            ' The two grids bind when the window first shows this page, before Load makes this table, and
+            ' Mono maps columns to fields only as a grid binds: bind them again, before the chart calls.
+            For Each Grid In {DataGridView_Monitor1, DataGridView_Monitor2}
+                Grid.DataSource = Nothing
+                Grid.DataSource = BindingSource_Monitor_Strategy
+            Next
             SetUpdateMonitorCheart()
 
             PriceObject_INI()

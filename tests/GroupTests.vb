@@ -597,4 +597,20 @@ Public Class GroupTests
             DeleteGroups("CGM")
         End Try
     End Sub
+
+    <Fact>
+    Public Sub MonitorGridShowsTheSymbolAndItsCountsFromTheMonitorTable()
+        Try
+            ListStrategies("C_W1:CTW:1:2:1:0", "C_W2:CTW:0:1:0:0")
+            SelectOnly("C_W1", "C_W2")
+            CreateGroup("CGW")
+            AppFixture.Run(Sub()
+                               M.SetSelectPage("Btn_Monitor")
+                               Dim Cells = M.DataGridView_Monitor1.Rows(M.BindingSource_Monitor_Strategy.Find("商品", "CTW")).Cells
+                               Assert.Equal("CTW,2,1,1,1,2", String.Join(",", {0, 3, 4, 5, 6, 9}.Select(Function(c) Cells(c).FormattedValue)))
+                           End Sub)
+        Finally
+            DeleteGroups("CGW")
+        End Try
+    End Sub
 End Class
