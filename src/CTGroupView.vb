@@ -112,11 +112,10 @@ Public Class CTGroupView
     End Sub
 
     ''' <summary>
-    ''' 未監控時把 BindingSource2 換成新的 dt2 (WelviTix.UpdateGroupView，條件篩選保留)，例如策略解除後移除已解除的策略。
-    ''' 監控中每次掃描都會產生新的 dt2，檢視中的選取會被蓋掉，所以不換。
+    ''' 把 BindingSource2 換成新的 dt2 (WelviTix.UpdateGroupView，條件篩選保留)，例如策略解除後移除已解除的策略。
+    ''' 監控中每次掃描都會產生新的 dt2，檢視中的選取由 WelviTix.Dt2Update 帶到新的 dt2。
     ''' </summary>
     Private Sub Timer_GroupView_Tick(sender As Object, e As EventArgs) Handles Timer_GroupView.Tick
-        If CTLogout.Switch_Start.Checked Then Exit Sub
         ' 解除全部策略後空群組會被移除 (SetRemoveGroup)，群組欄位已不在策略表時關閉檢視
         If Not WelviTix.GetDt().Columns.Contains(GroupName) Then CloseView() : Exit Sub
         WelviTix.UpdateGroupView()

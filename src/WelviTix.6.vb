@@ -284,8 +284,11 @@ Partial Public Class WelviTix
     Public Sub Dt2Update()
         Try
             ' Copy is a snapshot. Later edits to _dataTable are not seen in dt2 until this runs
-            ' again.
+            ' again. The group view's picks (選取) go over to the new copy, the list's selection does not.
+            Dim Picks As DataRow() = dt2.Select().Where(Function(r) r("選取").Equals(1)).ToArray
             dt2 = _dataTable.Copy
+            SetGroupView_SelectRelease()
+            For Each dr As DataRow In Picks : SetCRUD_GroupView("選取", dr("策略")) : Next
         Catch ex As Exception
             Log_Add("異常", "資料表2更新程序，" & ex.Message, True, False)
         End Try

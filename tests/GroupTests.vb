@@ -309,6 +309,39 @@ Public Class GroupTests
     End Sub
 
     <Fact>
+    Public Sub WhileMonitoringTheViewKeepsItsPicksAcrossScansAndUnbindsOnlyThem()
+        Try
+            ListStrategies("C_W1:CTW:1:1:0:0", "C_W2:CTW:1:1:0:0", "C_W3:CTW:1:1:0:0")
+            CreateGroup("CGW")
+            SelectOnly("C_W1", "C_W3")                                   ' the 策略清單 page's selection
+            AppFixture.Run(Sub() M.Btn_Start.PerformClick())
+            AppFixture.Run(Sub()
+                               Forms.CTActionCenter2.Btn_Start_Monitor_OK.PerformClick()
+                               ShowGroupPage()
+                               ClickCell(M.DataGridView_Group, 40, GridRow(M.DataGridView_Group, 2, "CGW"))
+                               M.Runing()                                    ' a scan replaces dt2
+                               ClickCell(Forms.CTGroupView.DataGridView_List, 0, GridRow(Forms.CTGroupView.DataGridView_List, 4, "C_W2"))
+                           End Sub)
+            Assert.True(AppFixture.WaitFor(Function() Forms.CTGroupView.Lab_List_SelectQty.Text = "選取1個項目"))
+            AppFixture.Run(Sub()
+                               Forms.CTGroupView.Btn_Sort_All.PerformClick()
+                               Forms.CTGroupView.Btn_Unbind.PerformClick()
+                               Forms.CTActionCenter2.Btn_GPview_SetStop_OK.PerformClick()
+                               Forms.CTActionCenter2.Btn_Cancel_Strategy_OK.PerformClick()
+                           End Sub)
+            Assert.True(AppFixture.WaitFor(Function() Row("CGW")("策略") = 2))
+            Assert.Equal("CGW,,CGW", String.Join(",", {"C_W1", "C_W2", "C_W3"}.Select(Function(s) Strategy(s)("CGW").ToString)))
+        Finally
+            AppFixture.Run(Sub()
+                               SystemTestHelp.StopMonitoring()
+                               Forms.CTGroupView.CloseView()
+                               M.SetSelectRelease()
+                           End Sub)
+            DeleteGroups("CGW")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub TradingSessionsDecideWhetherAGroupIsInSession()
         Dim T = Function(a As Integer, b As Integer) Now.AddMinutes(a).ToString("HH:mm") & "~" & Now.AddMinutes(b).ToString("HH:mm")
         AppFixture.Run(Sub()
