@@ -296,9 +296,11 @@ Partial Public Class WelviTix
     End Sub
     Public Sub SetDelFile(ByVal DR As DataRow)
         Try
-            ' A missing folder is skipped rather than treated as an error.
-            If My.Computer.FileSystem.DirectoryExists("C:\Program Files\" & DR("序號")) Then
-                My.Computer.FileSystem.DeleteDirectory("C:\Program Files\" & DR("序號"), FileIO.DeleteDirectoryOption.DeleteAllContents)
+            ' A missing folder is skipped rather than treated as an error. With this system's separator
+            ' the path names the copy on Mono too (MONO_IOMAP maps the copy, not DirectoryExists).
+            Dim Folder As String = ("C:\Program Files\" & DR("序號")).Replace("\"c, IO.Path.DirectorySeparatorChar)
+            If My.Computer.FileSystem.DirectoryExists(Folder) Then
+                My.Computer.FileSystem.DeleteDirectory(Folder, FileIO.DeleteDirectoryOption.DeleteAllContents)
             End If
         Catch ex As Exception
             Log_Add("異常", "移除設備資料夾程序，" & ex.Message, True, True)
@@ -335,7 +337,9 @@ Partial Public Class WelviTix
             ' Mark the device as opening before starting it, so a second click in the meantime
             ' sees a state.
             GV_SetNamedString(DR("位置"), "開啟中")
-            System.Diagnostics.Process.Start(DR("位置"))
+            ' 位置 as a full path with this system's separator: the same on Windows, and on Mono the
+            ' copy under the working directory (Mono's Process.Start would take C: for a drive).
+            System.Diagnostics.Process.Start(IO.Path.GetFullPath(CStr(DR("位置")).Replace("\"c, IO.Path.DirectorySeparatorChar)))
             Result = True
         Catch ex As Exception
             Log_Add("異常", "開啟下單設備程序，" & ex.Message, True, True)

@@ -357,9 +357,9 @@ Public Class DeviceTests
     End Sub
 
     <Fact>
-    Public Sub AddDeviceCopiesItsProgramAndDeleteRemovesIt()
+    Public Sub AddDeviceCopiesItsProgramOpenStartsItAndDeleteRemovesIt()
         Directory.CreateDirectory(AppFixture.Dir & "Device")
-        File.WriteAllText(AppFixture.Dir & "Device/CT策略交易平台.exe", "T4 device")
+        File.Copy(AppFixture.Dir & "explorer.exe", AppFixture.Dir & "Device/CT策略交易平台.exe", True)   ' a managed program: the explorer stand-in, which writes explorer.log when run
         Dim Before = AppFixture.Run(Function() Table("dt_Account").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("序號"))).ToArray())
         AppFixture.Run(Sub() Main.SetSelectPage("Btn_Account"))
         AppFixture.Run(Sub() Main.Btn_Add_Device.PerformClick())
@@ -372,17 +372,24 @@ Public Class DeviceTests
         Assert.Equal("C:\Program Files\" & No & "\CT策略交易平台.exe", Row("位置"))
         Assert.True(Row("離開") And Not Row("連線"))
         Dim Copied = AppFixture.Dir & "C:/Program Files/" & No & "/CT策略交易平台.exe"           ' MONO_IOMAP maps \ but keeps the drive letter as a folder
-        Assert.Equal("T4 device", File.ReadAllText(Copied))
+        Assert.True(File.Exists(Copied))
         Assert.Contains(No, File.ReadAllText(AppFixture.Dir & "DB/UserAccount"))
         Assert.True(AppFixture.Run(Function() Main.FlowLayoutPanel_Account.Controls.ContainsKey("AccPn_" & No)))
 
+        File.Delete(AppFixture.Dir & "explorer.log")
+        Dim n = AppFixture.LogCount()
+        AppFixture.Run(Sub() Ctrl(Of Button)("AccOpen_" & No).PerformClick())
+        Assert.True(AppFixture.WaitFor(Function() File.Exists(AppFixture.Dir & "explorer.log")))     ' the copy ran
+        Assert.Equal("開啟中", WelviTix.GV_GetNamedString(Row("位置"), ""))
+        Assert.DoesNotContain("異常", LogSince(n))
+        WelviTix.GV_SetNamedString(Row("位置"), "已登出")                                          ' as the device program does when it exits
+
         AppFixture.Run(Sub() Ctrl(Of Button)("AccDel_" & No).PerformClick())
         Assert.Equal("設備刪除", ActionPage())
-        Dim n = AppFixture.LogCount()
         AppFixture.Run(Sub() My.MyProject.Forms.CTActionCenter2.Btn_Device_Del_OK.PerformClick())
         Assert.Null(Device(No))
         Assert.False(AppFixture.Run(Function() Main.FlowLayoutPanel_Account.Controls.ContainsKey("AccPn_" & No)))
-        Directory.Delete(Path.GetDirectoryName(Copied), True)     ' SetDelFile's DirectoryExists("C:\...") is False under Mono: IOMAP maps opens, not Exists
+        Assert.False(Directory.Exists(Path.GetDirectoryName(Copied)))
         Assert.DoesNotContain(No, File.ReadAllText(AppFixture.Dir & "DB/UserAccount"))
         Assert.Contains("刪除一台下單設備，【" & No & "】", LogSince(n))
     End Sub

@@ -575,9 +575,10 @@ Public Class SystemSetupTests
         Run(Sub() Assert.False(Forms.CTOpacityScreen.Visible))
     End Sub
 
-    <Fact>
-    Public Sub ExpiredLicenceStopsMonitoringAndLogsOut()
+    <Theory, InlineData(False), InlineData(True)>
+    Public Sub ExpiredLicenceStopsMonitoringAndLogsOut(ok As Boolean)
         Try
+            File.Delete(AppFixture.Dir & "explorer.log")
             Dim n As Integer = LogCount()
             Run(Sub()
                 EnsureHost()
@@ -587,11 +588,12 @@ Public Class SystemSetupTests
             Assert.True(WaitFor(Function() ActionPage() = "權限過期"))  ' found by the scan
             Run(Sub()
                 Assert.False(Monitoring() OrElse Forms.CTLogout.Switch_Start.Checked OrElse Main.Btn_Start.Checked)
-                Forms.CTActionCenter2.Btn_Deadline_Cancel.PerformClick()
+                Call If(ok, Forms.CTActionCenter2.Btn_Deadline_OK, Forms.CTActionCenter2.Btn_Deadline_Cancel).PerformClick()
                 Assert.Equal("", ActionPage())
                 Assert.False(Main.Visible)
                 Assert.True(Forms.CTLogin.Visible)
             End Sub)
+            If ok Then Assert.True(WaitFor(Function() File.Exists(AppFixture.Dir & "explorer.log") AndAlso File.ReadAllText(AppFixture.Dir & "explorer.log") = "https://www.vendor-site.example/pricelist.html" & vbLf))  ' OK opens the price list
             Dim Log = LogSince(n)
             Assert.Contains("【異常】使用權限已過期", Log)
             Assert.Contains("【系統】系統登出", Log)
