@@ -96,8 +96,9 @@ Partial Public Class WelviTix
             Dim StrNew As String = Dir & "Backup\OblaVik.exe"
             ' The current executable is moved into Backup before the updater is started.
             MoveFile(StrExist, StrNew)
-            ' The form is hidden before the updater starts and closed after it has been launched.
-            Me.Hide() : Process.Start(Dir & "WelviTixBrokerUpdate.exe") : Me.Close()
+            ' The form is hidden before the updater starts and closed after it has been launched; the
+            ' path takes this system's separator (Mono would take the folder before Dir's "\" for its own).
+            Me.Hide() : Process.Start((Dir & "WelviTixBrokerUpdate.exe").Replace("\"c, IO.Path.DirectorySeparatorChar)) : Me.Close()
         Catch ex As Exception
             Log_Add("異常", "版本更新程序，" & ex.Message, True, True)
         End Try

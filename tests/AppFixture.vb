@@ -18,6 +18,7 @@ Public Class AppFixture
     Public Sub New()
         Environment.SetEnvironmentVariable("GV_DIR", Path.Combine(Path.GetTempPath(), "OblaVik.Tests.GV." & Process.GetCurrentProcess().Id))
         Environment.CurrentDirectory = Dir
+        Environment.SetEnvironmentVariable("PATH", Dir & ":" & Environment.GetEnvironmentVariable("PATH"))  ' the explorer stand-in
         For Each d In {"DB", "Log", "Report", "Strategy", "Backup"}
             If Directory.Exists(Dir & d) Then Directory.Delete(Dir & d, True)
             Directory.CreateDirectory(Dir & d)

@@ -634,16 +634,15 @@ Public Class GroupTests
     <Fact>
     Public Sub MonitorGridShowsTheSymbolAndItsCountsFromTheMonitorTable()
         Try
-            ListStrategies("C_W1:CTW:1:2:1:0", "C_W2:CTW:0:1:0:0")
-            SelectOnly("C_W1", "C_W2")
-            CreateGroup("CGW")
+            ListStrategies("C_Y1:CTY:1:2:1:0", "C_Y2:CTY:0:1:0:0")
+            CreateGroup("CGY")
             AppFixture.Run(Sub()
                                M.SetSelectPage("Btn_Monitor")
-                               Dim Cells = M.DataGridView_Monitor1.Rows(M.BindingSource_Monitor_Strategy.Find("商品", "CTW")).Cells
-                               Assert.Equal("CTW,2,1,1,1,2", String.Join(",", {0, 3, 4, 5, 6, 9}.Select(Function(c) Cells(c).FormattedValue)))
+                               Dim Cells = M.DataGridView_Monitor1.Rows(M.BindingSource_Monitor_Strategy.Find("商品", "CTY")).Cells
+                               Assert.Equal("CTY,2,1,1,1,2", String.Join(",", {0, 3, 4, 5, 6, 9}.Select(Function(c) Cells(c).FormattedValue)))
                            End Sub)
         Finally
-            DeleteGroups("CGW")
+            DeleteGroups("CGY")
         End Try
     End Sub
 End Class

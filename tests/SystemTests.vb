@@ -671,12 +671,22 @@ Public Class SystemSetupTests
     End Sub
 
     <Fact>
-    Public Sub OnlineUpdateMovesTheFileIntoBackup()
-        Dim Dir As String = Field(Of String)("Dir")  ' the exe folder as the update path names it
-        File.WriteAllText(AppFixture.Dir & "T1_update.bin", "new")
-        File.WriteAllText(AppFixture.Dir & "Backup/T1_update.bin", "old")
-        Run(Sub() Main.MoveFile(Dir & "T1_update.bin", Dir & "Backup\T1_update.bin"))
-        Assert.False(File.Exists(AppFixture.Dir & "T1_update.bin"))
-        Assert.Equal("new", File.ReadAllText(AppFixture.Dir & "Backup/T1_update.bin"))
+    Public Sub OnlineUpdateStartsTheUpdaterAndCloses()
+        Dim Exe As String = AppFixture.Dir & "OblaVik.exe", Backup As String = AppFixture.Dir & "Backup/OblaVik.exe"
+        File.WriteAllText(Backup, "old")  ' an earlier backup is replaced
+        File.Delete(AppFixture.Dir & "WelviTixBrokerUpdate.log")
+        Try
+            Run(Sub()
+                Main.SetSelectPage("Btn_Version")
+                Main.Btn_OnlineUpdate.PerformClick()
+            End Sub)
+            Main.BeginInvoke(Sub() Forms.CTActionCenter2.Btn_OnlineUpdate_OK.PerformClick())
+            Assert.True(Closed.WaitOne(5000))  ' the same close as 關閉系統
+            Restart()
+            Assert.True(WaitFor(Function() File.Exists(Exe) AndAlso Not File.Exists(Backup)))  ' the updater put the moved program back
+            Assert.True(File.Exists(AppFixture.Dir & "WelviTixBrokerUpdate.log"))
+        Finally
+            If Not File.Exists(Exe) Then File.Move(Backup, Exe)
+        End Try
     End Sub
 End Class
