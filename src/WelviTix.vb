@@ -456,13 +456,15 @@ Partial Public Class WelviTix
 
     ''' <summary>檢查下載物件是否存在</summary>
     Public Sub GetDownloadObject1(sPath As String, sFileName As String)
+        sPath = sPath.Replace("\"c, IO.Path.DirectorySeparatorChar)
         Try
             If My.Computer.FileSystem.FileExists(sPath) = False Then
-                Dim URL As String = "https://updates.example/files/" & sFileName
+                Dim URL As String = My.Settings.Update_Url & sFileName
                 Dim MyWebClient = New WebClient()
                 MyWebClient.DownloadFile(URL, sPath)   'webClient下載
             End If
         Catch ex As Exception
+            IO.File.Delete(sPath)   'Mono 下載失敗時留下空檔
             Log_Add("異常", "取得物件程序，" & ex.Message, True, True)
         End Try
     End Sub
@@ -472,7 +474,7 @@ Partial Public Class WelviTix
         Try
             If My.Computer.FileSystem.FileExists(sPath) = True Then
                 If GetExeDate(sPath, sFileName) = False Then Exit Sub
-                Dim URL As String = "https://updates.example/files/" & sFileName
+                Dim URL As String = My.Settings.Update_Url & sFileName
                 Dim MyWebClient = New WebClient()
                 MyWebClient.DownloadFile(URL, sPath)   'webClient下載
             End If

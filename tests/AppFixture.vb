@@ -5,7 +5,7 @@ Imports System.Threading
 ''' starts it, then the state a granted login leaves is set up (CTLogin.SetLoginOK, the one grant
 ''' path); the login itself is never passed. Default form instances are per thread, so every test
 ''' step runs on that thread through Run. The outside-services stand-in (stubs/Services) runs on a
-''' free port, where the settings point the licence, Telegram and LINE addresses.
+''' free port, where the settings point the licence, Telegram, LINE and download addresses.
 ''' </summary>
 Public Class AppFixture
     Implements IDisposable
@@ -30,6 +30,7 @@ Public Class AppFixture
         My.MySettings.Default.Licence_Url = Url & "/licence"
         My.MySettings.Default.Telegram_ApiUrl = Url
         My.MySettings.Default.LineNotify_Url = Url & "/api/notify"
+        My.MySettings.Default.Update_Url = Url & "/files/"
         Dim failure As Exception = Nothing
         Dim ui As New Thread(Sub()
                                  Do

@@ -96,6 +96,28 @@ Public Class SystemStartTests
     End Sub
 
     <Fact>
+    Public Sub MissingComponentsAreDownloadedOnceFromTheDownloadAddress()
+        Dim Folder As String = AppFixture.Dir & "C:/Program Files/TS Support/MultiCharts64/"  ' as MONO_IOMAP maps the program's path
+        Dim Bytes As Byte() = {71, 86, 0, 1, 255}
+        Directory.CreateDirectory(AppFixture.Dir & "files")
+        File.WriteAllBytes(AppFixture.Dir & "files/globalvariable.dll", Bytes)
+        Directory.CreateDirectory(Folder)
+        For Each f In {"GlobalVariable.dll", "CTOutput64.dll", "CTOutput32.dll"}
+            File.Delete(Folder & f)
+        Next
+        Run(Sub() Main.Log_Add("系統", "T1元件", False, False))
+        Dim n As Integer = LogCount(), Gets As Integer = ServicesLines("GET /files/").Length
+        Run(Sub() Main.GetAPPObject())
+        Assert.Equal(Bytes, File.ReadAllBytes(Folder & "GlobalVariable.dll"))
+        Assert.Equal(Gets + 3, ServicesLines("GET /files/").Length)
+        ' the names not served end in the code's own row (the second, the same message, is a repeat) and leave no file
+        Assert.Equal({"【異常】取得物件程序，The remote server returned an error: (404) Not Found."}, LogSince(n).Split(CChar(vbLf)))
+        Assert.False(File.Exists(Folder & "CTOutput64.dll") OrElse File.Exists(Folder & "CTOutput32.dll"))
+        Run(Sub() Main.GetAPPObject())  ' as at the next start: only the names still missing are asked for
+        Assert.Equal({"GET /files/ctoutput64.dll", "GET /files/ctoutput32.dll"}, ServicesLines("GET /files/").Skip(Gets + 3).Select(Function(l) l.Split(CChar(vbTab))(1)))
+    End Sub
+
+    <Fact>
     Public Sub OpenOnceCheckSharesTheStatusWithAnotherInstance()
         Dim Key As String = Field(Of String)("UpdateKey")
         Assert.Equal("連線中", WelviTix.GV_GetNamedString(Key, ""))  ' set by the running window's Shown

@@ -325,6 +325,18 @@ Namespace My
                 Me("LineNotify_Url") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8650/files/")>  _
+        Public Property Update_Url() As String
+            Get
+                Return CType(Me("Update_Url"),String)
+            End Get
+            Set
+                Me("Update_Url") = value
+            End Set
+        End Property
     End Class
 End Namespace
 

@@ -4,6 +4,8 @@
 '        (support chat: CTLogin.SetErrorReturn / SetProblemUpload, CTNotify log upload); replies a sent Message.
 '   POST /api/notify  - LINE Notify (form field message, Bearer token); replies {"status":200,"message":"ok"}.
 '   POST /licence     - the licence server; always refuses (HTTP 403, body NG).
+'   GET /files/<name> - the product's download server (GetAPPObject, GetChangeObject): the bytes of the file <name>
+'        in the third argument's folder (default: files beside the log), 404 where there is none.
 ' Each request is appended to services.log in the working directory (or the second argument).
 Imports System.IO
 Imports System.Net
@@ -18,13 +20,14 @@ Module Services
     Sub Main(args As String())
         Dim Port As String = If(args.Length > 0, args(0), "8650")
         Dim LogFile As String = If(args.Length > 1, args(1), "services.log")
+        Dim Files As String = If(args.Length > 2, args(2), IO.Path.Combine(IO.Path.GetDirectoryName(IO.Path.GetFullPath(LogFile)), "files"))
         Dim Listener As New HttpListener()
         Listener.Prefixes.Add("http://127.0.0.1:" & Port & "/")
         Listener.Start()
         Console.WriteLine("Services stand-in on http://127.0.0.1:" & Port & "/, log " & LogFile)
         Do
             Dim Ctx As HttpListenerContext = Listener.GetContext()
-            Dim Status As Integer = 200, Reply As String, Fields As String
+            Dim Status As Integer = 200, Reply As String, Fields As String, Data As Byte() = Nothing
             Try
                 Dim Body As String = New StreamReader(Ctx.Request.InputStream, Encoding.UTF8).ReadToEnd()
                 Dim Path As String = Ctx.Request.Url.AbsolutePath
@@ -39,6 +42,8 @@ Module Services
                     Reply = "{""status"":200,""message"":""ok""}"
                 ElseIf Path = "/licence" Then
                     Status = 403 : Reply = "NG"
+                ElseIf Path.StartsWith("/files/") AndAlso File.Exists(IO.Path.Combine(Files, IO.Path.GetFileName(Path))) Then
+                    Data = File.ReadAllBytes(IO.Path.Combine(Files, IO.Path.GetFileName(Path))) : Reply = ""
                 Else
                     Status = 404 : Reply = "{""ok"":false,""error_code"":404,""description"":""Not Found""}"
                 End If
@@ -46,9 +51,9 @@ Module Services
             Catch ex As Exception
                 Status = 500 : Reply = ex.Message
             End Try
-            Dim Bytes As Byte() = Encoding.UTF8.GetBytes(Reply)
+            Dim Bytes As Byte() = If(Data, Encoding.UTF8.GetBytes(Reply))
             Ctx.Response.StatusCode = Status
-            Ctx.Response.ContentType = If(Reply.StartsWith("{"), "application/json", "text/plain") & "; charset=utf-8"
+            Ctx.Response.ContentType = If(Data IsNot Nothing, "application/octet-stream", If(Reply.StartsWith("{"), "application/json", "text/plain") & "; charset=utf-8")
             Ctx.Response.OutputStream.Write(Bytes, 0, Bytes.Length)
             Ctx.Response.Close()
         Loop
