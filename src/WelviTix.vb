@@ -438,7 +438,7 @@ Partial Public Class WelviTix
     Public Sub GetUpdateVer()
         Dim FileName As String = ""
         FileName = "WelviTixBrokerUpdate.exe"
-        Dim UpdateName As String = Dir & FileName
+        Dim UpdateName As String = (Dir & FileName).Replace("\"c, IO.Path.DirectorySeparatorChar)
         Call GetChangeObject(UpdateName, FileName.ToLower)
     End Sub
 
