@@ -30,7 +30,7 @@ Module Services
             Dim Status As Integer = 200, Reply As String, Fields As String, Data As Byte() = Nothing
             Try
                 Dim Body As String = New StreamReader(Ctx.Request.InputStream, Encoding.UTF8).ReadToEnd()
-                Dim Path As String = Ctx.Request.Url.AbsolutePath
+                Dim Path As String = Ctx.Request.Url.AbsolutePath, Served As String = IO.Path.Combine(Files, IO.Path.GetFileName(Path))
                 Fields = GetFields(Body, Ctx.Request.ContentType)
                 If Regex.IsMatch(Path, "^/bot[^/]+/send(Message|Document)$") Then
                     MessageId += 1
@@ -42,8 +42,8 @@ Module Services
                     Reply = "{""status"":200,""message"":""ok""}"
                 ElseIf Path = "/licence" Then
                     Status = 403 : Reply = "NG"
-                ElseIf Path.StartsWith("/files/") AndAlso File.Exists(IO.Path.Combine(Files, IO.Path.GetFileName(Path))) Then
-                    Data = File.ReadAllBytes(IO.Path.Combine(Files, IO.Path.GetFileName(Path))) : Reply = ""
+                ElseIf Path.StartsWith("/files/") AndAlso File.Exists(Served) Then
+                    Data = File.ReadAllBytes(Served) : Reply = ""
                 Else
                     Status = 404 : Reply = "{""ok"":false,""error_code"":404,""description"":""Not Found""}"
                 End If
