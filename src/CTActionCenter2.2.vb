@@ -172,10 +172,10 @@ Partial Public Class CTActionCenter2
         Dim aSplit As String
         For i = 0 To TB_ProblemMsg.Lines.Length - 1
             If TB_ProblemMsg.Lines(i) = "" Then Continue For
-            ' The separator depends on the line index, not on whether text was already added.
-            ' Lines {"", "a", "b"} give "|a|b", lines {"a", "", "b"} give "a|b", and an empty box
+            ' The separator depends on whether text was already added, not on the line index.
+            ' Lines {"", "a", "b"} give "a|b", lines {"a", "", "b"} give "a|b", and an empty box
             ' gives "".
-            aSplit = If(i > 0, "|", "")
+            aSplit = If(NewMsg <> "", "|", "")
             NewMsg += aSplit + TB_ProblemMsg.Lines(i)
         Next
         Return NewMsg

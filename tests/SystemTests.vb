@@ -478,7 +478,7 @@ Public Class SystemLogTests
                                  Assert.Equal("日誌上傳", ActionPage())
                                  If upload Then .Btn_Log_Upload_OK.PerformClick() Else .Btn_Log_Upload_Cancel.PerformClick()
                                  Assert.Equal("問題回報", ActionPage())
-                                 .TB_ProblemMsg.Text = msg & vbCrLf & vbCrLf & "T1第二行"
+                                 .TB_ProblemMsg.Text = vbCrLf & msg & vbCrLf & vbCrLf & "T1第二行"           ' blank lines first and between
                                  .Btn_Log_ProblemUpload_OK.PerformClick()
                                  Assert.Equal("", ActionPage())
                              End With
