@@ -260,7 +260,7 @@ Partial Public Class CTFiter
         If N3 <> "" And Not Btn_Show_Eva3.Text = N3 Then Btn_Show_Eva3.Text = N3
         If N4 <> "" And Not Btn_Show_Eva4.Text = N4 Then Btn_Show_Eva4.Text = N4
         If N5 <> "" And Not Btn_Show_Eva5.Text = N5 Then Btn_Show_Eva5.Text = N5
-        If N6 <> "" And N1 <> "" And Not Btn_Show_Eva6.Text = N6 Then Btn_Show_Eva6.Text = N6
+        If N6 <> "" And Not Btn_Show_Eva6.Text = N6 Then Btn_Show_Eva6.Text = N6
         If N7 <> "" And Not Btn_Show_Eva7.Text = N7 Then Btn_Show_Eva7.Text = N7
         If N8 <> "" And Not Btn_Show_Eva8.Text = N8 Then Btn_Show_Eva8.Text = N8
         If N9 <> "" And Not Btn_Show_Eva9.Text = N9 Then Btn_Show_Eva9.Text = N9
