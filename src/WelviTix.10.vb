@@ -126,6 +126,7 @@ Partial Public Class WelviTix
                 Dt2Update()
             End If
         Catch ex As Exception
+            Log_Add("異常", "名次排序程序，" & ex.Message, True, True)
         End Try
     End Sub
 
