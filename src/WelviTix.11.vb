@@ -65,7 +65,7 @@ Partial Public Class WelviTix
 
     End Sub
     Public Sub SetGroupHideSymb(ByVal sender As Object, ByVal e As EventArgs)
-        Dim btn As Guna2GradientButton = CType(sender, Guna2GradientButton)
+        Dim btn As Control = CType(sender, Control)
         ' The loop variables are Object, so Name, Text and Visible are resolved at run time. This
         ' needs Option Strict Off.
         For Each MsgPnael_Name In FlowLayoutPanel_Group.Controls
@@ -74,11 +74,11 @@ Partial Public Class WelviTix
             If MsgPnael_Name.Name.split("_")(0) = "GPPn" Then
                 For Each ctrName In MsgPnael_Name.Controls
                     If ctrName.Name.split("_")(0) = "GPSymb" Then
-                        ' The symbol control's Text is matched to the clicked button's Name, which
-                        ' for filter buttons is the symbol itself. Both card layouts name that
-                        ' control GPSymb_ and put the symbol in its Text, so one button filters
-                        ' both kinds.
-                        If ctrName.text = btn.Name Then
+                        ' The symbol control's Text is matched to the clicked button's Text, which
+                        ' for filter buttons and card symbol buttons is the symbol itself. Both card
+                        ' layouts name that control GPSymb_ and put the symbol in its Text, so one
+                        ' button filters both kinds.
+                        If ctrName.text = btn.Text Then
                             ' Each click flips the current state rather than setting it, so a
                             ' second click brings the cards back. Cards already hidden another way
                             ' become visible again.
@@ -118,7 +118,7 @@ Partial Public Class WelviTix
 
         With Label_1
             .Name = "GPName_" & name
-            .Text = "GPName_" & name
+            .Text = name
             .ForeColor = Color.FromArgb(255, 255, 255)
             .Font = New Font("Segoe UI", 9, FontStyle.Bold)
             .Width = 178
