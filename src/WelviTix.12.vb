@@ -23,7 +23,7 @@ Partial Public Class WelviTix
                         C_objResult.text = sQty
 
                     ElseIf C_objResult.Name.Equals("GPRatioBar_" & GPname) Then
-                        Dim dRatiobar As Guna2CircleProgressBar = C_objResult
+                        Dim dRatiobar As Guna2ProgressBar = C_objResult
                         dRatiobar.Value = Abs(Int(sRatio))
 
                         '逐一處理測試
