@@ -76,7 +76,7 @@ Partial Public Class WelviTix
     ''' Guna2Panel, or DirectCast throws.
     ''' </summary>
     Sub SetMouseMove(sender As Object, e As MouseEventArgs)
-        If _MouseDown Then
+        If _MouseDown AndAlso e.Button = MouseButtons.Left Then
 
             Dim Btn As Guna2CircleButton = DirectCast(sender, Guna2CircleButton)
             Dim GP As Guna2Panel = DirectCast(Btn.Parent, Guna2Panel)
@@ -90,7 +90,7 @@ Partial Public Class WelviTix
     End Sub
 
     Private Sub FlowLayoutPanel_Group_DragEnter(sender As Object, e As DragEventArgs) Handles FlowLayoutPanel_Group.DragEnter
-        e.Effect = DragDropEffects.All
+        e.Effect = If(e.Data.GetDataPresent(GetType(DropControl)), DragDropEffects.All, DragDropEffects.None)
     End Sub
     Private Sub FlowLayoutPanel_Group_DragDrop(sender As Object, e As DragEventArgs) Handles FlowLayoutPanel_Group.DragDrop
 
