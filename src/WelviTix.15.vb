@@ -337,7 +337,9 @@ Partial Public Class WelviTix
             If loc_FLP1.Name.split("_")(0) = "MoEmpty" Then Findlist.Add(loc_FLP1.name)
         Next
         For i As Integer = 0 To Findlist.Count - 1
+            Dim loc_DelCtrl As Control = FlowLayoutPanel_Price.Controls(CStr(Findlist(i)))
             FlowLayoutPanel_Price.Controls.RemoveByKey(Findlist(i))
+            If loc_DelCtrl IsNot Nothing Then loc_DelCtrl.Dispose()
             ' With DelALL False only the first placeholder found is removed, one per call.
             If DelALL = False Then Exit For
         Next
