@@ -211,18 +211,23 @@ Partial Public Class WelviTix
         If Rows.Count = 0 Then
             AccOrderChart_Reset(ACC_CHART, True)
         Else
-            ' The arrays get one slot per row. A repeated 代碼 is skipped and leaves a Nothing slot,
-            ' so rows A, B, A give SymbNames {A, B, Nothing}.
+            ' The arrays get one slot per row. A repeated 代碼 is skipped and the arrays are then
+            ' trimmed to the distinct codes, so rows A, B, A give SymbNames {A, B}.
             Dim SymbNames(Rows.Count - 1) As String
             Dim SymbOrder(Rows.Count - 1) As String
             Dim SymbStock(Rows.Count - 1) As String
+            Dim N As Integer = 0
             For I = 0 To Rows.Count - 1
                 If Array.IndexOf(SymbNames, Rows(I)("代碼")) < 0 Then
-                    SymbNames(I) = Rows(I)("代碼")
-                    SymbOrder(I) = Rows(I)("訊號")
-                    SymbStock(I) = Rows(I)("庫存")
+                    SymbNames(N) = Rows(I)("代碼")
+                    SymbOrder(N) = Rows(I)("訊號")
+                    SymbStock(N) = Rows(I)("庫存")
+                    N += 1
                 End If
             Next
+            ReDim Preserve SymbNames(N - 1)
+            ReDim Preserve SymbOrder(N - 1)
+            ReDim Preserve SymbStock(N - 1)
             SetSymbOrderChart(ACC_CHART, SymbNames, SymbOrder, SymbStock)
         End If
     End Sub
