@@ -214,6 +214,9 @@ Partial Public Class WelviTix
 
             End If
         Catch ex As Exception
+            Me.Invoke(Sub()
+                          Log_Add("系統", ex.ToString(), True, False)
+                      End Sub)
         End Try
     End Sub
 
