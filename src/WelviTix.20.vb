@@ -186,13 +186,17 @@ Partial Public Class WelviTix
     Public Function GetMyreport() As DataTable
         Return dt_MyReport
     End Function
+    ''' <summary>The filter for a group's member rows: the group's name quoted as a column and as a value.</summary>
+    Public Function GetGroupFilter(GroupName As String) As String
+        Return "[" & GroupName.Replace("\", "\\").Replace("]", "\]") & "]='" & GroupName.Replace("'", "''") & "'"
+    End Function
     Public Sub SetUpdateSignalPF(ByVal strategyName As String, ByVal PF As Decimal, ByVal reduce As Decimal)
         Try
             Dim DRS_Group As DataRow() = dt_Group.Select
             For i = 0 To DRS_Group.Count - 1
                 ' _dataTable has one column per group name. A strategy belongs to a group when
                 ' that column holds the group's own name.
-                Dim DR_StrategyPool As DataRow() = _dataTable.Select(DRS_Group(i).Item("群組") & "='" & DRS_Group(i).Item("群組") & "'" & "and 策略='" & strategyName & "'")
+                Dim DR_StrategyPool As DataRow() = _dataTable.Select(GetGroupFilter(DRS_Group(i).Item("群組")) & " and 策略='" & Replace(strategyName, "'", "''") & "'")
                 If DR_StrategyPool.Count > 0 Then
                     Dim IsNew = dt_Profit.Rows.Find(DRS_Group(i).Item("群組")) Is Nothing
                     Dim DR_Profit As DataRow = If(IsNew, dt_Profit.NewRow(), dt_Profit.Rows.Find(DRS_Group(i).Item("群組")))
@@ -332,13 +336,14 @@ Partial Public Class WelviTix
                 dt = GetOldReportData(dt, DRS(i).Item("群組"))
             End If
 
+            If Not dt.Columns.Contains("累計績效") Then dt.Columns.Add("累計績效", Type.GetType("System.Decimal"))
             Dim Report = dt.Select
             For j = 0 To Report.Count - 1
                 If j = 0 Then
                     Report(j).Item("累計績效") = Val(Report(j).Item("原績效"))
                 Else
-                    ' Each 累計績效 uses only the previous row's 原績效 and this row's 原績效.
-                    Report(j).Item("累計績效") = Val(Report(j - 1).Item("原績效")) + Val(Report(j).Item("原績效"))
+                    ' Each 累計績效 adds this row's 原績效 to the previous row's 累計績效.
+                    Report(j).Item("累計績效") = Val(Report(j - 1).Item("累計績效")) + Val(Report(j).Item("原績效"))
                 End If
             Next
         Next
