@@ -403,18 +403,25 @@ Partial Public Class WelviTix
 
             Next
             ' The pause between passes is ScanTime_Value × 10 ms, so a setting of 50 gives 500 ms.
-            ' An exception anywhere in the pass lands in the empty Catch and skips this sleep, so
-            ' the next pass starts at once.
+            ' An exception anywhere in the pass ends it early, and the Catch waits the same pause
+            ' before the next pass starts.
             Thread.Sleep(My.Settings.ScanTime_Value * 10)
         Catch ex As Exception
+            Debug.WriteLine("BackgroundWorker_Run1: " & ex.Message)
+            Thread.Sleep(My.Settings.ScanTime_Value * 10)
         End Try
     End Sub
 
     ''' <summary>
     ''' 策略 is the primary key, so a second change for the same strategy before UpdateONOFF clears
-    ''' the table raises ConstraintException. value receives S(4) converted to Int16.
+    ''' the table updates the existing row. value receives S(4) converted to Int16.
     ''' </summary>
     Sub SetOnOffTable(Name As String, value As Int16)
+        Dim existing As DataRow = dt_ChangeOnOff.Rows.Find(Name)
+        If existing IsNot Nothing Then
+            existing.Item("ONOFF") = value
+            Return
+        End If
         Dim dtr As DataRow = dt_ChangeOnOff.NewRow
         dtr.Item("策略") = Name
         dtr.Item("ONOFF") = value
