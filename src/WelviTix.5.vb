@@ -111,7 +111,9 @@ Partial Public Class WelviTix
                 Dim myConverter As New ImageConverter() '資料表圖片轉換
                 ' Only the image is rebuilt from 停用 and 上下架. An exception stops the loop silently,
                 ' leaving the later rows unchanged.
-                dr(Dr_count).Item("上下架Img") = myConverter.ConvertTo(GetONOFFimg(dr(Dr_count).Item("停用"), dr(Dr_count).Item("上下架")), Type.GetType("System.Byte[]"))
+                Using onoffImg As Bitmap = GetONOFFimg(dr(Dr_count).Item("停用"), dr(Dr_count).Item("上下架"))
+                    dr(Dr_count).Item("上下架Img") = myConverter.ConvertTo(onoffImg, Type.GetType("System.Byte[]"))
+                End Using
             Next
         Catch ex As Exception
 
