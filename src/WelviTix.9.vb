@@ -305,8 +305,12 @@ Partial Public Class WelviTix
             ' The progress bar is set first because its rendering becomes the picture. 獲利Img and
             ' 回檔Img therefore carry the same image at a value from 1 to 99.
             Guna2ProgressBar1.Value = rd.Next(1, 100)
-            newRow("獲利Img") = MyIMG.ConvertTo(Paneltobitmap(Guna2ProgressBar1), System.Type.GetType("System.Byte[]"))  '獲利Img
-            newRow("回檔Img") = MyIMG.ConvertTo(Paneltobitmap(Guna2ProgressBar1), System.Type.GetType("System.Byte[]"))  '回檔Img
+            Using bmpProfit As Image = Paneltobitmap(Guna2ProgressBar1)
+                newRow("獲利Img") = MyIMG.ConvertTo(bmpProfit, System.Type.GetType("System.Byte[]"))  '獲利Img
+            End Using
+            Using bmpDrawdown As Image = Paneltobitmap(Guna2ProgressBar1)
+                newRow("回檔Img") = MyIMG.ConvertTo(bmpDrawdown, System.Type.GetType("System.Byte[]"))  '回檔Img
+            End Using
             newRow("交易時段Img") = MyIMG.ConvertTo(My.Resources.tradON, System.Type.GetType("System.Byte[]")) '交易時段
             newRow("查看Img") = MyIMG.ConvertTo(My.Resources.eye_fill_O, System.Type.GetType("System.Byte[]")) '查看Img
             newRow("設定Img") = MyIMG.ConvertTo(My.Resources.settings_4_fill, System.Type.GetType("System.Byte[]")) '設定Img
