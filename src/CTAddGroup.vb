@@ -64,7 +64,7 @@ Public Class CTAddGroup
             With WelviTix
                 Dim dt_Group As DataTable = .GetDt_Group()
                 Dim SelectRows As DataRow() = .GetDt().Select("選取='1'")
-                Dim ModuleRows As DataRow() = If(.GetSearchMoudle(ModuleName), dt_Group.Select("模組='" & ModuleName & "'"), Nothing)
+                Dim ModuleRows As DataRow() = If(.GetSearchMoudle(ModuleName), dt_Group.Select("模組='" & Replace(ModuleName, "'", "''") & "'"), Nothing)
                 Dim IMG As New ImageConverter
                 Dim DR As DataRow = dt_Group.NewRow
                 For i = 0 To CTAddGroupRule.RuleColumns.Count - 1

@@ -59,7 +59,7 @@ Public Class CTAddGroupRule
     Public Sub SetSaveEdit()
         Try
             With WelviTix
-                For Each DR As DataRow In .GetDt_Group().Select("模組='" & ModuleName & "'")
+                For Each DR As DataRow In .GetDt_Group().Select("模組='" & Replace(ModuleName, "'", "''") & "'")
                     Dim QuoteSwitch As String = DR("監控報價").ToString
                     Dim QuoteMinute As String = DR("監控分鐘").ToString
                     SetRowRule(DR)

@@ -44,7 +44,7 @@ Public Class CTGroupView
 
     ''' <summary>dt2 中本群組符合條件的策略</summary>
     Function GetGroupRows(Condition As String) As DataRow()
-        Return CType(WelviTix.BindingSource2.DataSource, DataTable).Select(GroupName & "='" & GroupName & "'" & Condition)
+        Return CType(WelviTix.BindingSource2.DataSource, DataTable).Select(WelviTix.GetGroupFilter(GroupName) & Condition)
     End Function
 
     ''' <summary>選取數量 (用語同策略清單) 與各條件的策略數</summary>

@@ -100,13 +100,13 @@ Partial Public Class WelviTix
                 SetRankingNewNO(rGroupName, rItem, rType)
                 ' The column named after the group holds the group name on member rows. Disabled
                 ' rows sort first, then the chosen item and direction.
-                results = _dataTable.Select(rGroupName & "='" & rGroupName & "'", "停用 DESC , " & rItem & " " & rType)
+                results = _dataTable.Select(GetGroupFilter(rGroupName), "停用 DESC , " & rItem & " " & rType)
                 If GetTimeStatus Then
                     Log_Add("群組", "執行名次排序更新作業【群組名稱 : " & rGroupName & "】", False, False)
                 End If
             Case Else
                 ' Without a re-rank, the stored ranking column gives the order.
-                results = _dataTable.Select(rGroupName & "='" & rGroupName & "'", "停用 DESC , " & rGroupName & "Ranking ASC")
+                results = _dataTable.Select(GetGroupFilter(rGroupName), "停用 DESC , [" & rGroupName & "Ranking] ASC")
         End Select
 
         Return results
@@ -114,7 +114,7 @@ Partial Public Class WelviTix
 
     Public Sub SetRankingNewNO(sGroupName As String, sItem As String, sType As String)
         Try
-            Dim dr As DataRow() = _dataTable.Select(sGroupName & "='" & sGroupName & "'", "停用 DESC , " & sItem & " " & sType)
+            Dim dr As DataRow() = _dataTable.Select(GetGroupFilter(sGroupName), "停用 DESC , " & sItem & " " & sType)
 
             For i = 0 To dr.Count - 1
                 ' Ranks are 1-based in the sorted order, so disabled rows take the top numbers.
@@ -510,7 +510,7 @@ Partial Public Class WelviTix
     End Function
 
     Public Function GetSearchMoudle(name As String) As Boolean
-        Dim dr As DataRow() = dt_Group.Select("模組='" & name & "'")
+        Dim dr As DataRow() = dt_Group.Select("模組='" & Replace(name, "'", "''") & "'")
         Return If(dr.Length > 0, True, False)
     End Function
 End Class

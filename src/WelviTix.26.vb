@@ -97,7 +97,7 @@ Partial Public Class WelviTix
 
             For Each DR As DataRow In dt_Group.Select()
                 Dim gName As String = DR("群組")
-                Dim Members As DataRow() = _dataTable.Select(gName & "='" & gName & "'")
+                Dim Members As DataRow() = _dataTable.Select(GetGroupFilter(gName))
                 '群組沒有策略則移除
                 If SetRemoveGroup(CShort(Members.Count), gName) Then Continue For
                 Dim RowUnchanged As Boolean = DR.RowState = DataRowState.Unchanged

@@ -554,6 +554,8 @@ Public Class GroupTests
             CreateGroup("CGP")
             ListStrategies("C_P2:CTP:1:2:0:0")
             CreateGroup("CGP2")
+            SelectOnly("C_P1")
+            CreateGroup("CG P'3")                                       ' a name with a space and a quote
             Dim Rep As DataTable = AppFixture.Run(Function() M.GetMyreport().Clone())
             Rep.Rows.Add(1, Today.AddDays(-1), "CGP", 50D, 0D, 0D)
             Rep.WriteXml(AppFixture.Dir & "Report/CGP")
@@ -561,6 +563,7 @@ Public Class GroupTests
             AppFixture.Run(Sub() M.Runing())
             Assert.Equal(120D, AppFixture.Run(Function() CDec(M.dt_Profit.Rows.Find("CGP")("原績效"))))
             Assert.Equal(0D, AppFixture.Run(Function() CDec(M.dt_Profit.Rows.Find("CGP2")("原績效"))))
+            Assert.Equal(120D, AppFixture.Run(Function() CDec(M.dt_Profit.Rows.Find("CG P'3")("原績效"))))
             ' 績效報告 on the card: the report file's day plus today's profit row
             AppFixture.Run(Sub()
                                ShowGroupPage()
@@ -581,7 +584,7 @@ Public Class GroupTests
             Assert.Equal({"50", "0"}, {Row("CGP")("ShortPF").ToString, Row("CGP2")("ShortPF").ToString})
         Finally
             AppFixture.Run(Sub() Forms.CTReport.Hide())
-            DeleteGroups("CGP", "CGP2")
+            DeleteGroups("CGP", "CGP2", "CG P'3")
         End Try
     End Sub
 
