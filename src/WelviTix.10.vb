@@ -88,7 +88,6 @@ Partial Public Class WelviTix
     End Function
 
     Public Function SetRanking(ResetSwitch As Boolean, RankingSwitch As Boolean, rGroupName As String, rItem As String, rType As String, rDotTime As String, rGapTime As Short, rTradTimeStatus As Boolean) As DataRow()
-        Dim ckTrue As Boolean = True
         Dim results As DataRow()
         Dim GetTimeStatus As Boolean = GetTimeOutUpdate(rDotTime, rGapTime)
         ' VB's And binds tighter than Or, so a reset alone re-ranks, while a ranking request also
@@ -96,7 +95,7 @@ Partial Public Class WelviTix
         Dim swithc As Boolean = ResetSwitch Or RankingSwitch And GetTimeStatus And rTradTimeStatus
 
         Select Case swithc
-            Case ckTrue
+            Case True
                 SetRankingNewNO(rGroupName, rItem, rType)
                 ' The column named after the group holds the group name on member rows. Disabled
                 ' rows sort first, then the chosen item and direction.
@@ -144,11 +143,9 @@ Partial Public Class WelviTix
     End Function
 
     Public Function GetTimeOutUpdate(sReset As Boolean, DotTime As String, GapTime As Short) As Boolean
-        Dim ckTrue As Boolean = True
-
         ' A reset skips the time check and always reports timed out.
         Select Case sReset
-            Case ckTrue
+            Case True
                 Return True
         End Select
 
@@ -306,10 +303,8 @@ Partial Public Class WelviTix
     End Sub
 
     Public Sub SetBtnHideShow_Group(switch As Boolean)
-        Dim ckTrue As Boolean = True
-
         Select Case switch
-            Case ckTrue
+            Case True
                 ' A tooltip is set only when its text differs.
                 If Not Guna2HtmlToolTip1.GetToolTip(Btn_Group_Filter) = "刪除" Then Guna2HtmlToolTip1.SetToolTip(Btn_Group_Filter, "刪除")
                 If Not Guna2HtmlToolTip1.GetToolTip(Btn_Group_SelectAll) = "全部取消" Then Guna2HtmlToolTip1.SetToolTip(Btn_Group_SelectAll, "全部取消")

@@ -175,7 +175,6 @@ Partial Public Class WelviTix
     ''' <returns>策略內容</returns>
     ''' <remarks></remarks>
     Public Function GetStrategyInfo(ByVal StrategyName As String) As String
-        Dim ddd As Boolean = True
         Dim myResult As String = ""
         Try
             ' The name is appended directly, so AddStrategy_Path must end with a path separator.
@@ -188,7 +187,7 @@ Partial Public Class WelviTix
                 LossStrategyArray.Add(StrategyName)
             Else
 
-                If FileStatus = ddd Then
+                If FileStatus Then
                     '檢查有無啟動DLL功能，優先取用
                     If My.Settings.Setup_DLL_Switch Then
                         myResult = GV_GetNamedString(StrategyName, "")
