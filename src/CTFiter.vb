@@ -174,9 +174,9 @@ Partial Public Class CTFiter
     ''' last.
     ''' </summary>
     Private Sub Btn_Cancel_Click(sender As Object, e As EventArgs) Handles Btn_OK.Click, Btn_Cancel.Click
-        Dim uu As Guna.UI2.WinForms.Guna2Button = sender
+        Dim activeBTN As Guna.UI2.WinForms.Guna2Button = sender
         CloseFrom(True)
-        Select Case uu.Name
+        Select Case activeBTN.Name
             Case "Btn_OK"
                 SetFiterOK()
                 WelviTix.SetOpenStartStatus("完成排序顯示程序")
