@@ -402,14 +402,13 @@ Partial Public Class WelviTix
                 End If
 
             Next
-            ' The pause between passes is ScanTime_Value × 10 ms, so a setting of 50 gives 500 ms.
-            ' An exception anywhere in the pass ends it early, and the Catch waits the same pause
-            ' before the next pass starts.
-            Thread.Sleep(My.Settings.ScanTime_Value * 10)
         Catch ex As Exception
             Debug.WriteLine("BackgroundWorker_Run1: " & ex.Message)
-            Thread.Sleep(My.Settings.ScanTime_Value * 10)
         End Try
+        ' The pause between passes is ScanTime_Value × 10 ms, so a setting of 50 gives 500 ms.
+        ' An exception anywhere in the pass ends it early, and the same pause follows before the
+        ' next pass starts.
+        Thread.Sleep(My.Settings.ScanTime_Value * 10)
     End Sub
 
     ''' <summary>
