@@ -194,7 +194,7 @@ Partial Public Class WelviTix
             Else
                 WsClient = session
                 Dim myPort As String = session.RemoteEndPoint.Port.ToString
-                Dim formatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
+                Dim formatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter With {.Binder = New DataTableBinder}
 
                 Dim dt As DataTable = CType(formatter.Deserialize(New MemoryStream(value)), System.Data.DataTable)
                 Select Case dt.TableName
@@ -220,6 +220,16 @@ Partial Public Class WelviTix
         End Try
     End Sub
 
+    ''' <summary>A client's frame may name only a DataTable and the Version it carries; any other type is refused before it is made.</summary>
+    Private Class DataTableBinder
+        Inherits System.Runtime.Serialization.SerializationBinder
+        Public Overrides Function BindToType(assemblyName As String, typeName As String) As Type
+            For Each t In {GetType(DataTable), GetType(Version)}
+                If typeName = t.FullName Then Return t
+            Next
+            Throw New System.Runtime.Serialization.SerializationException(typeName)
+        End Function
+    End Class
 
     Sub ReturnGroupSignal(ByVal PortID As String)
         Dim formatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter

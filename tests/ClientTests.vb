@@ -51,7 +51,7 @@ Public Class WsPeer
         Ws.SendAsync(New ArraySegment(Of Byte)(Text.Encoding.UTF8.GetBytes(Message)), WebSocketMessageType.Text, True, CancellationToken.None).Wait()
     End Sub
 
-    Public Sub Send(Table As DataTable)
+    Public Sub Send(Table As Object)
         Dim Data As New MemoryStream
         Call New BinaryFormatter().Serialize(Data, Table)
         Ws.SendAsync(New ArraySegment(Of Byte)(Data.ToArray()), WebSocketMessageType.Binary, True, CancellationToken.None).Wait()
@@ -506,6 +506,8 @@ Public Class ClientListTests
             Assert.True(AppFixture.WaitFor(Function() Client(DateCode) Is Nothing))
             Assert.Contains("【訂閱】刪除訂閱 - 姓名:T4 Dan", LogSince(n))
             Assert.DoesNotContain(DateCode, File.ReadAllText(AppFixture.Dir & "DB/UserClient"))
+            Crm.Send(New ArrayList From {"AddClient"})                                        ' a frame that holds no table is refused unread
+            Assert.True(AppFixture.WaitFor(Function() AppFixture.LogSince(n).Contains("SerializationException: System.Collections.ArrayList")))
         End Using
     End Sub
 
