@@ -144,7 +144,9 @@ Partial Public Class WelviTix
             GV_SetNamedString(UpdateKey, "已登出")
             Application.Exit()
         Catch ex As Exception
-
+            MsgBox("關閉系統存檔失敗，" & ex.Message)
+            GV_SetNamedString(UpdateKey, "已登出")
+            Application.Exit()
         End Try
 
     End Sub

@@ -291,6 +291,23 @@ Public Class SystemStartTests
         Assert.Equal("已登出", WelviTix.GV_GetNamedString(Field(Of String)("UpdateKey"), ""))
         Restart()
         Assert.NotNull(Run(Function() StrategyRow("T1_EXIT")))
+
+        Directory.Move(Dir & "DB", Dir & "DB.away")                                   ' a save that fails is told, and the close still ends
+        Try
+            Run(Sub() Forms.CTActionCenter2.SetActionCenter("關閉系統", "", ""))
+            Main.BeginInvoke(Sub() Forms.CTActionCenter2.Btn_Exit_System_OK.PerformClick())
+            Dim Box As Form = Nothing
+            Assert.True(WaitFor(Function()
+                                    Box = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
+                                    Return Box IsNot Nothing
+                                End Function))
+            Main.BeginInvoke(Sub() Box.Close())
+            Assert.True(Closed.WaitOne(5000))
+            Assert.Equal("已登出", WelviTix.GV_GetNamedString(Field(Of String)("UpdateKey"), ""))
+        Finally
+            Directory.Move(Dir & "DB.away", Dir & "DB")
+        End Try
+        Restart()
     End Sub
 
     <Fact>
