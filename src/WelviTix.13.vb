@@ -49,7 +49,7 @@ Partial Public Class WelviTix
     End Sub
 
 
-    Sub DelMoveFunction()
+    Sub DelMoveFunction(GP As Guna2Panel)
         Dim Btn As New Guna2CircleButton
         With Btn
             .FillColor = Color.FromArgb(35, 48, 68)
@@ -64,6 +64,7 @@ Partial Public Class WelviTix
             AddHandler .MouseMove, AddressOf SetMouseMove
         End With
         Me.Guna2HtmlToolTip1.SetToolTip(Btn, "移動位置")
+        GP.Controls.Add(Btn)
     End Sub
 
     Sub SetMouseDown(sender As Object, e As MouseEventArgs)
